@@ -487,7 +487,7 @@ Partial Public Class Form6950
 
             For i = startReg To stopReg
                 .AutoRead = False
-                regVal = .get_regs(i)
+                regVal = .regs(i)
 
                 If HexButton.Checked Then
                     ' Hex gives no leading zeros, e.g. 10 shows as A.
@@ -502,7 +502,7 @@ Partial Public Class Form6950
     End Sub
 
     ''' <summary>
-    ''' Parses each box in the current base, clamps it to 0..255 and stores it with set_regs, then
+    ''' Parses each box in the current base, clamps it to 0..255 and stores it with regs, then
     ''' writes the whole range in one writeRegs call. It then redisplays without reading back, so
     ''' the boxes show the clamped value, e.g. 1FF shows as FF.
     ''' </summary>
@@ -529,7 +529,7 @@ Partial Public Class Form6950
                     regVal = 0
                 End If
 
-                .set_regs(i, regVal)
+                .regs(i) = regVal
             Next
 
             status = .writeRegs(startReg, stopReg, False, True)
@@ -646,7 +646,7 @@ Partial Public Class Form6950
 
     ''' <summary>
     ''' Toggles one bit of registers 1 to 21, working from the box name. For example, BB0A3 is
-    ''' register 0x0A (10), bit 3, mask 8. The byte comes from get_regs and the row is redrawn
+    ''' register 0x0A (10), bit 3, mask 8. The byte comes from regs and the row is redrawn
     ''' without reading the part. Renaming a box breaks this parse.
     ''' </summary>
     Private Sub BBBoxClick(ByVal sender As System.Object,
@@ -755,7 +755,7 @@ Partial Public Class Form6950
         With Regs6950
             .AutoRead = False
             .AutoWrite = True
-            byteVal = CByte(.get_regs(reg))
+            byteVal = CByte(.regs(reg))
 
             ' Bit is 1 when the bit is currently set, so bitVal True means it is clear and is
             ' about to be set.
@@ -763,9 +763,9 @@ Partial Public Class Form6950
             bitVal = (Bit = 0)
 
             If bitVal Then
-                .set_regs(reg, byteVal Or bitMask)
+                .regs(reg) = byteVal Or bitMask
             Else
-                .set_regs(reg, byteVal And Not bitMask)
+                .regs(reg) = byteVal And Not bitMask
             End If
 
             updateRegBox(reg, reg, False)

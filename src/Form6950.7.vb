@@ -1064,7 +1064,7 @@ Partial Public Class Form6950
         ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
         With Me
             ' The dialog's FileOk does the actual save. The menu item only opens the dialog.
-            settings.saveSettingsToFile(SaveFileDialog1, .settings, Regs6950)
+            saveSettingsToFile(SaveFileDialog1, .settings, Regs6950)
         End With
     End Sub
 
@@ -1074,7 +1074,7 @@ Partial Public Class Form6950
         ' A non-empty fileNameStr loads that file without the dialog being shown.
         If fileNameStr <> "" Then OpenFileDialog1.FileName = fileNameStr
         With Me
-            settings.loadSettingsFromFile(OpenFileDialog1, .settings, Regs6950)
+            loadSettingsFromFile(OpenFileDialog1, .settings, Regs6950)
         End With
         updateRecBWMenu()
         updateEnAlertsMenu()

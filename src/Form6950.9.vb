@@ -13,6 +13,8 @@ Partial Public Class Form6950
     Inherits System.Windows.Forms.Form
 
 #Region "Generic Functions"
+    Private g As Graphics   'Kept by justifyStr for measuring strings
+
     ''' <summary>
     ''' Pads srcStr with spaces on both sides to roughly fill pixSize pixels in the given font.
     ''' Strings already at or past that width come back unchanged. Example: a 100 px target, a 70 px
