@@ -17,17 +17,17 @@ Public Class DC590
     Private pRegs(33) As Byte
 
     Public Sub New()
-        ' Power-up defaults: R = 1, N = 25, M = 2, SYNC_EN = 1, LKEN = 1, LKCT = 3, LKWIN = 3,
+        ' Power-up defaults: R = 1, N = 100, M = 4, SYNC_EN = 1, LKEN = 1, LKCT = 3, LKWIN = 3,
         ' SYNCMD = 2, LVCMS = 1, RDIVOUT = 1. Register 0 reads as a locked loop.
         pRegs(0) = &H4
         pRegs(3) = &H8
         pRegs(5) = &HF0
         pRegs(8) = 1
-        pRegs(10) = 25
+        pRegs(10) = 100
         pRegs(11) = &H84
         For output As Integer = 0 To 4
             pRegs(12 + 2 * output) = &H80
-            pRegs(13 + 2 * output) = 2
+            pRegs(13 + 2 * output) = 4
         Next
         pRegs(21) = pRegs(21) Or &H80
         pRegs(22) = (REVCODE << 5) Or PARTCODE
