@@ -732,17 +732,21 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Private Sub drawLegend(ByVal g As Graphics, ByVal area As ChartArea, ByVal areaRect As RectangleF, ByVal whole As RectangleF)
             For Each legend As Legend In Legends
                 If Not legend.Enabled Then Continue For
+                Dim shown As New List(Of Series)
+                For Each s As Series In Series
+                    If s.IsVisibleInLegend And s.Points.Count > 0 And (s.Legend = "" Or s.Legend = legend.Name) Then shown.Add(s)
+                Next
                 Dim y As Single = area.plotRect.Top
+                If legend.Alignment = StringAlignment.Center Then y = area.plotRect.Top + (area.plotRect.Height - shown.Count * (legend.Font.Height + 2)) / 2
                 Dim x As Single = areaRect.Right + 4
                 If x > whole.Right - 40 Then x = area.plotRect.Right - 100
-                For Each s As Series In Series
-                    If Not s.IsVisibleInLegend Or s.Points.Count = 0 Or (s.Legend <> "" And s.Legend <> legend.Name) Then Continue For
+                For Each s As Series In shown
                     Dim text As String = If(s.LegendText <> "", s.LegendText, s.Name)
                     Using p As Pen = makePen(s.Color, Math.Max(1, s.BorderWidth), s.BorderDashStyle)
                         g.DrawLine(p, x, y + legend.Font.Height \ 2, x + 20, y + legend.Font.Height \ 2)
                     End Using
                     g.DrawString(text, legend.Font, Brushes.Black, x + 24, y)
-                    y += g.MeasureString(text, legend.Font).Height + 2
+                    y += legend.Font.Height + 2
                 Next
             Next
         End Sub
