@@ -449,7 +449,7 @@ Partial Public Class Form6950
         SuspendEvents = False
     End Sub
     Private Sub SuggestButton_Click(Optional ByVal sender As System.Object = Nothing, Optional ByVal e As System.EventArgs = Nothing, _
-                           Optional ByVal doBW As Boolean = True)
+                           Optional ByVal doBW As Boolean = True) Handles SuggestButton.Click
         'ACTION: Try to find values to put in design parameters from existing program settings
 
         Regs6950.AutoRead = False

@@ -204,6 +204,7 @@ Partial Public Class Form6950
     End Sub
 
     Private Sub TroubleshootMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles TroubleshootMenuItem.Click
+        TroubleshootDialog.ShowDialog()
     End Sub
 
     Private Sub UpdateToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UpdateToolStripMenuItem.Click

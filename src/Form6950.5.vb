@@ -1162,7 +1162,7 @@ Partial Public Class Form6950
 
     Private Sub RESET_RBox_CheckedChanged(Optional ByVal sender As System.Object = Nothing,
                                           Optional ByVal e As System.EventArgs = Nothing,
-                                          Optional ByVal writePart As Boolean = True)
+                                          Optional ByVal writePart As Boolean = True) Handles RESET_RBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         With Regs6950
             If RESET_RBox.Checked = False Then

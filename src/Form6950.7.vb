@@ -41,7 +41,7 @@ Partial Public Class Form6950
     ''' on its own.
     ''' </summary>
     Private Sub CPCHIBox_CheckedChanged(Optional ByVal sender As Object = Nothing, _
-        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPCHIBox.CheckedChanged
 
         If SuspendEvents Then Exit Sub
         With Regs6950
@@ -67,7 +67,7 @@ Partial Public Class Form6950
 
 
     Private Sub CPCLOBox_CheckedChanged(Optional ByVal sender As Object = Nothing, _
-        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPCLOBox.CheckedChanged
 
         If SuspendEvents Then Exit Sub
         With Regs6950
@@ -88,7 +88,7 @@ Partial Public Class Form6950
     End Sub
 
     Private Sub CPMIDBox_CheckedChanged(Optional ByVal sender As Object = Nothing, _
-        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles CPMIDBox.CheckedChanged
 
         If SuspendEvents Then Exit Sub
         With Regs6950
@@ -123,7 +123,7 @@ Partial Public Class Form6950
 
 #Region "LKEN LKCT LKWIN"
     Private Sub LKENBox_CheckedChanged(Optional ByVal sender As Object = Nothing, _
-        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles LKENBox.CheckedChanged
 
         If SuspendEvents Then Exit Sub
         With Regs6950
@@ -144,7 +144,7 @@ Partial Public Class Form6950
 
 
     Private Sub LKWINBox_SelectedIndexChanged(Optional ByVal sender As Object = Nothing, _
-        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles LKWINBox.SelectedIndexChanged
 
         If SuspendEvents Then Exit Sub
         Dim i As Byte
@@ -174,7 +174,7 @@ Partial Public Class Form6950
     End Sub
 
     Private Sub LKCTBox_SelectedIndexChanged(Optional ByVal sender As Object = Nothing, _
-        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles LKCTBox.SelectedIndexChanged
 
         If SuspendEvents Then Exit Sub
         Dim i As Byte
@@ -280,7 +280,7 @@ Partial Public Class Form6950
 
 #Region "INV_ST"
     Private Sub INV_STBox_CheckedChanged(Optional ByVal sender As Object = Nothing, _
-        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles INV_STBox.CheckedChanged
         If SuspendEvents Then Exit Sub
         With Regs6950
             .AutoWrite = writePart
@@ -327,7 +327,7 @@ Partial Public Class Form6950
 #Region "x"
     Private Sub xBox_CheckedChanged(Optional ByVal sender As Object = Nothing, _
             Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True, _
-            Optional ByVal sendIndex As Int16 = 0)
+            Optional ByVal sendIndex As Int16 = 0) Handles x0Box.CheckedChanged, x1Box.CheckedChanged, x2Box.CheckedChanged, x3Box.CheckedChanged, x4Box.CheckedChanged, x5Box.CheckedChanged
         If SuspendEvents Then Exit Sub
 
         Dim myBox As System.Windows.Forms.CheckBox
@@ -410,7 +410,7 @@ Partial Public Class Form6950
 
 #Region "Power Down"
     Private Sub PDALLBox_CheckedChanged(Optional ByVal sender As Object = Nothing, _
-        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PDALLBox.CheckedChanged
 
         If SuspendEvents Then Exit Sub
         With Regs6950
@@ -438,7 +438,7 @@ Partial Public Class Form6950
     End Sub
 
     Private Sub PDPLLBox_CheckedChanged(Optional ByVal sender As Object = Nothing, _
-        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PDPLLBox.CheckedChanged
 
         If SuspendEvents Then Exit Sub
         With Regs6950
@@ -466,7 +466,7 @@ Partial Public Class Form6950
 
 
     Private Sub PDVCOACBox_CheckedChanged(Optional ByVal sender As Object = Nothing, _
-        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PDVCOACBox.CheckedChanged
 
         If SuspendEvents Then Exit Sub
         With Regs6950
@@ -494,7 +494,7 @@ Partial Public Class Form6950
 
 
     Private Sub PDREFACBox_CheckedChanged(Optional ByVal sender As Object = Nothing, _
-        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles PDREFACBox.CheckedChanged
 
         If SuspendEvents Then Exit Sub
         With Regs6950
@@ -523,7 +523,7 @@ Partial Public Class Form6950
 
 #Region "RES6950"
     Private Sub RES6950Box_CheckedChanged(Optional ByVal sender As Object = Nothing, _
-        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True)
+        Optional ByVal e As EventArgs = Nothing, Optional ByVal writePart As Boolean = True) Handles RES6950Box.CheckedChanged
 
         If SuspendEvents Then Exit Sub
 
@@ -957,7 +957,7 @@ Partial Public Class Form6950
 
     Private Sub RefreshStatButton_Click(Optional ByVal sender As Object = Nothing, _
             Optional ByVal e As EventArgs = Nothing, _
-            Optional ByVal readPart As Boolean = True)
+            Optional ByVal readPart As Boolean = True) Handles RefreshStatButton.Click
         ' SuspendEvents is always cleared on exit, whatever it was on entry. Calling this from
         ' inside a block that set SuspendEvents ends the suppression early.
         SuspendEvents = True
@@ -1070,7 +1070,7 @@ Partial Public Class Form6950
 
     Public Sub OpenFileDialog1_FileOk(Optional ByVal sender As Object = Nothing, _
             Optional ByVal e As System.ComponentModel.CancelEventArgs = Nothing, _
-            Optional ByVal fileNameStr As String = "")
+            Optional ByVal fileNameStr As String = "") Handles OpenFileDialog1.FileOk
         ' A non-empty fileNameStr loads that file without the dialog being shown.
         If fileNameStr <> "" Then OpenFileDialog1.FileName = fileNameStr
         With Me

@@ -259,7 +259,7 @@ Partial Public Class Form6950
     ''' Resets any zoom and clears both cursors: the X cursor through NaN and the second cursor by
     ''' emptying the marker series.
     ''' </summary>
-    Private Sub oscChart_MouseDoubleClick(sender As Object, e As MouseEventArgs)
+    Private Sub oscChart_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles oscChart.DoubleClick
         Dim serIndex As Integer
         With oscChart.ChartAreas(0)
             With .AxisX.ScaleView

@@ -204,6 +204,7 @@ Public Class TroubleshootDialog
                 Else
                     fillText(msgStr, freqBoxes, 0, True, 1)
                     N = .Regs6950.N
+                    O = .Regs6950.M(0)
                     Fvco = dS.CalcFvcoMHz
                     PART = .Regs6950.PART
                     'Test if Fvco is in range

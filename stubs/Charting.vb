@@ -89,7 +89,15 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public MustInherit Class ChartNamedElement
+        Friend owner As Chart
         Public Property Name As String = ""
+
+        ''' <summary>
+        ''' Redraws the chart that holds the element, as the real control does when its data change.
+        ''' </summary>
+        Friend Sub changed()
+            If owner IsNot Nothing Then owner.Invalidate()
+        End Sub
     End Class
 
     ''' <summary>
@@ -97,6 +105,12 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
     ''' </summary>
     Public Class NamedCollection(Of T As ChartNamedElement)
         Inherits Collection(Of T)
+        Friend chart As Chart
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As T)
+            item.owner = chart
+            MyBase.InsertItem(index, item)
+        End Sub
         Default Public Overloads ReadOnly Property Item(ByVal name As String) As T
             Get
                 For Each element As T In Me
@@ -171,6 +185,21 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
     Public Class DataPointCollection
         Inherits Collection(Of DataPoint)
+        Private ReadOnly series As Series
+
+        Public Sub New(ByVal owner As Series)
+            series = owner
+        End Sub
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As DataPoint)
+            MyBase.InsertItem(index, item)
+            series.changed()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            series.changed()
+        End Sub
 
         Public Function AddXY(ByVal xValue As Double, ByVal yValue As Double) As Integer
             Add(New DataPoint With {.XValue = xValue, .YValues = {yValue}})
@@ -219,7 +248,11 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public Property SmartLabelStyle As New SmartLabelStyle
         Public Property XValueType As ChartValueType
         Public Property YValueType As ChartValueType
-        Public ReadOnly Property Points As New DataPointCollection
+        Public ReadOnly Property Points As DataPointCollection
+
+        Public Sub New()
+            Points = New DataPointCollection(Me)
+        End Sub
 
         ''' <summary>
         ''' The custom properties as one string, "name=value, name=value".
@@ -420,6 +453,10 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class Cursor
+        Private ReadOnly area As ChartArea
+        Public Sub New(ByVal owner As ChartArea)
+            area = owner
+        End Sub
         Public Property AutoScroll As Boolean = True
         Public Property Interval As Double = 1
         Public Property IntervalType As DateTimeIntervalType
@@ -428,6 +465,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public Property Position As Double = Double.NaN
         Public Sub SetCursorPosition(ByVal newPosition As Double)
             Position = newPosition
+            area.changed()
         End Sub
     End Class
 
@@ -438,14 +476,16 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public Property BorderDashStyle As ChartDashStyle
         Public ReadOnly Property Position As New ElementPosition
         Public ReadOnly Property InnerPlotPosition As New ElementPosition
-        Public ReadOnly Property CursorX As New Cursor
-        Public ReadOnly Property CursorY As New Cursor
+        Public ReadOnly Property CursorX As Cursor
+        Public ReadOnly Property CursorY As Cursor
         Public ReadOnly Property AxisX As Axis
         Public ReadOnly Property AxisY As Axis
         Public ReadOnly Property AxisX2 As Axis
         Public ReadOnly Property AxisY2 As Axis
 
         Public Sub New()
+            CursorX = New Cursor(Me)
+            CursorY = New Cursor(Me)
             AxisX = New Axis(Me, False)
             AxisY = New Axis(Me, True)
             AxisX2 = New Axis(Me, False)
@@ -473,6 +513,8 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public Event CursorPositionChanged As EventHandler
 
         Public Sub New()
+            ChartAreas.chart = Me
+            Series.chart = Me
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
             BackColor = Color.White
         End Sub

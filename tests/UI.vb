@@ -18,6 +18,18 @@ Friend Module UI
     ''' </summary>
     Public ReadOnly Messages As New List(Of String)
 
+    Private ReadOnly pending As New Dictionary(Of String, Action(Of Form))
+    Private running As Boolean
+    Private tickFailure As ExceptionDispatchInfo
+
+    ''' <summary>
+    ''' Runs the action on the next form of this type that opens, then closes the form: for
+    ''' dialogs the program shows modally.
+    ''' </summary>
+    Public Sub OnShown(ByVal typeName As String, ByVal action As Action(Of Form))
+        pending(typeName) = action
+    End Sub
+
     Public Sub Run(ByVal action As Action)
         If uiThread Is Nothing Then
             Dim ready As New ManualResetEvent(False)
@@ -41,6 +53,8 @@ Friend Module UI
                                failure = ExceptionDispatchInfo.Capture(ex)
                            End Try
                        End Sub)
+        If failure Is Nothing Then failure = tickFailure
+        tickFailure = Nothing
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
@@ -63,6 +77,17 @@ Friend Module UI
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.Close()
+            ElseIf pending.ContainsKey(f.GetType().Name) And Not running And f.Visible Then
+                Dim action As Action(Of Form) = pending(f.GetType().Name)
+                pending.Remove(f.GetType().Name)
+                running = True
+                Try
+                    action(f)
+                Catch ex As Exception
+                    tickFailure = ExceptionDispatchInfo.Capture(ex)
+                End Try
+                running = False
                 f.Close()
             End If
         Next
