@@ -21,7 +21,7 @@ Partial Public Class Form6950
     ''' <summary>
     ''' Indexes 0 to 2, so three values.
     ''' </summary>
-    Public FpfdList(2) As Double
+    Public FpfdList() As Double = {50.0, 25.0, 10.0}    'Fpfd in MHz above which Suggest picks LKWIN 0, 1 or 2
     Public plot As New plotting.plotFuncs
     ''' <summary>
     ''' Indexes 0 to 4, so each array holds five flags.

@@ -427,6 +427,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         End Function
 
         Public Function PixelPositionToValue(ByVal position As Double) As Double
+            If area.owner IsNot Nothing Then area.owner.layoutAreas(area.owner.ClientSize)
             Dim plot As RectangleF = area.plotRect
             Dim t As Double
             If vertical Then t = (plot.Bottom - position) / plot.Height Else t = (position - plot.Left) / plot.Width
@@ -471,7 +472,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
     Public Class ChartArea
         Inherits ChartNamedElement
-        Friend plotRect As RectangleF
+        Friend areaRect, plotRect As RectangleF
         Public Property BackImageWrapMode As ChartImageWrapMode
         Public Property BorderDashStyle As ChartDashStyle
         Public ReadOnly Property Position As New ElementPosition
@@ -554,6 +555,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         ''' </summary>
         Public Function HitTest(ByVal x As Integer, ByVal y As Integer) As HitTestResult
             Dim result As New HitTestResult
+            layoutAreas(ClientSize)
             Dim best As Double = 6
             For Each s As Series In Series
                 Dim area As ChartArea = areaOf(s)
@@ -581,6 +583,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             MyBase.OnMouseClick(e)
             If e.Button <> MouseButtons.Left Or ChartAreas.Count = 0 Then Return
             Dim area As ChartArea = ChartAreas(0)
+            layoutAreas(ClientSize)
             If Not area.CursorX.IsUserEnabled Or Not axesReady(area) Then Return
             If Not area.plotRect.Contains(e.X, e.Y) Then Return
             Dim position As Double = area.AxisX.PixelPositionToValue(e.X)
@@ -642,20 +645,30 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                                   outer.Width * p.Width / 100, outer.Height * p.Height / 100)
         End Function
 
+        ''' <summary>
+        ''' Places each chart area and its plot rectangle in a chart of this size.
+        ''' </summary>
+        Friend Sub layoutAreas(ByVal size As Size)
+            Dim whole As New RectangleF(0, 0, size.Width, size.Height)
+            For Each area As ChartArea In ChartAreas
+                area.areaRect = percentRect(whole, area.Position, New RectangleF(0, 0, 100, 100))
+                area.plotRect = percentRect(area.areaRect, area.InnerPlotPosition, New RectangleF(12, 8, 84, 80))
+            Next
+        End Sub
+
         Private Sub draw(ByVal g As Graphics, ByVal size As Size)
             Dim whole As New RectangleF(0, 0, size.Width, size.Height)
+            layoutAreas(size)
             Dim textBrush As Brush = Brushes.Black
             If (AntiAliasing And AntiAliasingStyles.Graphics) <> 0 Then g.SmoothingMode = SmoothingMode.AntiAlias
             If Titles.Count > 0 Then
                 g.DrawString(Titles(0).Text, Titles(0).Font, textBrush, New RectangleF(0, 2, size.Width, Titles(0).Font.Height + 4), New StringFormat With {.Alignment = StringAlignment.Center})
             End If
             For Each area As ChartArea In ChartAreas
-                Dim areaRect As RectangleF = percentRect(whole, area.Position, New RectangleF(0, 0, 100, 100))
-                area.plotRect = percentRect(areaRect, area.InnerPlotPosition, New RectangleF(12, 8, 84, 80))
                 If area.plotRect.Width < 2 Or area.plotRect.Height < 2 Then Continue For
-                If axesReady(area) Then drawArea(g, area, areaRect)
+                If axesReady(area) Then drawArea(g, area, area.areaRect)
                 g.DrawRectangle(Pens.Black, area.plotRect.X, area.plotRect.Y, area.plotRect.Width, area.plotRect.Height)
-                drawLegend(g, area, areaRect, whole)
+                drawLegend(g, area, area.areaRect, whole)
             Next
             For Each a As Annotation In Annotations
                 drawAnnotation(g, a, whole)

@@ -67,7 +67,7 @@ Public Class DC590
     Public ReadOnly Property EE590(ByVal address As Short) As String
         Get
             If address >= pCount590 Or address < 0 Then Return ""
-            If failure = "noboard" Then Return "NO BOARD"
+            If failure = "noboard" Then Return ""
             Return "CALTEZA,EVAL-BOARD"
         End Get
     End Property
@@ -127,11 +127,10 @@ Public Class DC590
                         reg = nextReg(reg)
                     End If
                 Case "R"
+                    ' Without the board nothing answers, so nothing is read back.
                     If board And reg >= 0 Then
                         reply &= Right("0" & Hex(pRegs(reg)), 2)
                         reg = nextReg(reg)
-                    Else
-                        reply &= "FF"
                     End If
             End Select
             i += 1

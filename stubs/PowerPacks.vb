@@ -115,8 +115,15 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
         ''' PrintAction: to a preview dialog, to the printer, or to PrintFileName.
         ''' </summary>
         Public Sub Print(ByVal printForm As Form, ByVal printFlags As PrintOption)
+            ' The client area as it stands on the screen, children included; a part off the screen
+            ' stays blank.
             Dim image As New Bitmap(Math.Max(1, printForm.ClientSize.Width), Math.Max(1, printForm.ClientSize.Height))
-            printForm.DrawToBitmap(image, New Rectangle(Point.Empty, image.Size))
+            Dim area As New Rectangle(printForm.PointToScreen(Point.Empty), image.Size)
+            Dim shown As Rectangle = Rectangle.Intersect(area, Screen.FromControl(printForm).Bounds)
+            Using g As Graphics = Graphics.FromImage(image)
+                g.Clear(printForm.BackColor)
+                If Not shown.IsEmpty Then g.CopyFromScreen(shown.Location, New Point(shown.X - area.X, shown.Y - area.Y), shown.Size)
+            End Using
             Using document As New PrintDocument
                 document.DocumentName = DocumentName
                 If PrinterSettings IsNot Nothing Then document.PrinterSettings = PrinterSettings

@@ -26,4 +26,26 @@ Public Class TroubleshootTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub APoweredDownPartIsReportedAndTheLaterChecksWait()
+        UI.Run(Sub()
+                   Dim form As Form6950 = UI.StartProgram()
+                   form.PDALLBox.Checked = True
+                   Dim dialog As TroubleshootDialog = troubleshoot(form)
+                   Assert.Equal("Chip powered down. Clear PDALL bit.", dialog.pdBox1.Text)
+                   Assert.Equal("", dialog.pllBox1.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DisabledCommunicationStopsTheChecks()
+        UI.Run(Sub()
+                   Dim form As Form6950 = UI.StartProgram()
+                   form.DisableToolStripMenuItem.PerformClick()
+                   Dim dialog As TroubleshootDialog = troubleshoot(form)
+                   Assert.Equal("Comm not enabled. Enable Comm and Write All.", dialog.commBox1.Text)
+                   Assert.Equal("", dialog.freqBox1.Text)
+               End Sub)
+    End Sub
+
 End Class

@@ -3,6 +3,9 @@ Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
+' The forms are the program's default instances, so one test at a time uses them.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs test code on one thread that owns the program's forms and runs their message loop, as the
 ''' program's own start does, and answers the message boxes the program shows.
@@ -73,6 +76,47 @@ Friend Module UI
         Return form
     End Function
 
+    ''' <summary>
+    ''' Raises an event of a control or component as the user's action does, through its protected
+    ''' On... method (OnKeyDown, OnLeave, OnClick, OnMouseClick, OnFileOk ...).
+    ''' </summary>
+    Public Sub Raise(ByVal target As Object, ByVal onMethod As String, ByVal e As EventArgs)
+        Try
+            target.GetType().GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+        Catch ex As TargetInvocationException
+            ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' A register of the part as the DC590 stand-in holds it, read through the program's own link.
+    ''' </summary>
+    Public Function PartRegister(ByVal form As Form6950, ByVal reg As Byte) As Byte
+        form.Regs6950.readRegs(reg, reg, False, False)
+        form.Regs6950.AutoRead = False
+        Return form.Regs6950.regs(reg)
+    End Function
+
+    ''' <summary>
+    ''' Types text into a box and presses Enter.
+    ''' </summary>
+    Public Sub Enter(ByVal box As Control, ByVal text As String)
+        box.Text = text
+        Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next showing of a file dialog as a user does: the file name typed in, then its
+    ''' Open or Save button.
+    ''' </summary>
+    Public Sub ChooseFile(ByVal dialog As FileDialog, ByVal fileName As String)
+        OnShown("DialogForm", Sub(f)
+                                  Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+                                  DirectCast(field("fileNameComboBox"), ComboBox).Text = fileName
+                                  DirectCast(field("openSaveButton"), Button).PerformClick()
+                              End Sub)
+    End Sub
+
     Private Sub closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles closer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             If f.GetType().Name = "MessageBoxForm" Then
@@ -88,7 +132,7 @@ Friend Module UI
                     tickFailure = ExceptionDispatchInfo.Capture(ex)
                 End Try
                 running = False
-                f.Close()
+                If Not f.IsDisposed AndAlso f.Visible Then f.Close()
             End If
         Next
     End Sub
