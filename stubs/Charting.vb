@@ -15,27 +15,21 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
     Public Enum ChartElementType
         [Nothing]
         DataPoint
-        PlottingArea
     End Enum
     Public Enum ChartDashStyle
         NotSet
         Dash
         DashDot
-        DashDotDot
         Dot
         Solid
     End Enum
     Public Enum AxisEnabled
         Auto
-        [True]
         [False]
     End Enum
     Public Enum TextOrientation
         Auto
-        Horizontal
-        Rotated90
         Rotated270
-        Stacked
     End Enum
     Public Enum DateTimeIntervalType
         Auto
@@ -43,36 +37,28 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
     End Enum
     Public Enum LegendTableStyle
         Auto
-        Wide
         Tall
     End Enum
     Public Enum SeriesChartType
-        Point
         Line
         StepLine
     End Enum
     <Flags()> Public Enum AntiAliasingStyles
-        None = 0
         Text = 1
         Graphics = 2
         All = 3
     End Enum
     Public Enum ChartImageWrapMode
-        Tile
-        Unscaled = 100
-        Scaled = 4
+        Unscaled
     End Enum
     <Flags()> Public Enum LabelAutoFitStyles
-        None = 0
         IncreaseFont = 1
         DecreaseFont = 2
         WordWrap = 64
     End Enum
     Public Enum TickMarkStyle
-        None
         OutsideArea
         InsideArea
-        AcrossAxis
     End Enum
     Public Enum ChartValueType
         Auto
@@ -632,7 +618,6 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             Select Case style
                 Case ChartDashStyle.Dash : p.DashStyle = DashStyle.Dash
                 Case ChartDashStyle.DashDot : p.DashStyle = DashStyle.DashDot
-                Case ChartDashStyle.DashDotDot : p.DashStyle = DashStyle.DashDotDot
                 Case ChartDashStyle.Dot : p.DashStyle = DashStyle.Dot
             End Select
             Return p
