@@ -928,8 +928,14 @@ Partial Public Class Form6950
             End Select
         End With
     End Sub
+    ' The tab page last entered. Mono raises a page's Enter at every focus change inside it, so
+    ' each handler below does its work only when its page is entered after another.
+    Private enteredPage As TabPage
+
     Private Sub RegisterTabPag_Enter(ByVal sender As Object, ByVal e As System.EventArgs) _
                                                              Handles RegisterTabPage.Enter
+        If enteredPage Is RegisterTabPage Then Exit Sub
+        enteredPage = RegisterTabPage
 
         updateAllRegBoxes(True)
 
@@ -937,6 +943,8 @@ Partial Public Class Form6950
 
     Private Sub SystemTabPage_Enter(ByVal sender As Object, ByVal e As System.EventArgs) _
                                                             Handles SystemTabPage.Enter
+        If enteredPage Is SystemTabPage Then Exit Sub
+        enteredPage = SystemTabPage
 
         updateAllSysBoxes(True)
 
@@ -949,6 +957,8 @@ Partial Public Class Form6950
 
     Private Sub LoopTabPage_Enter(ByVal sender As Object, ByVal e As System.EventArgs) _
                                                           Handles LoopTabPage.Enter
+        If enteredPage Is LoopTabPage Then Exit Sub
+        enteredPage = LoopTabPage
         updateAllLoopBoxes(True)
     End Sub
 #End Region

@@ -34,8 +34,10 @@ Public Class RegisterTabTests
                    Dim form As Form6950 = UI.StartProgram()
                    form.MainTabControl.SelectedTab = form.RegisterTabPage
                    form.RdAllButton.PerformClick()
+                   form.ActiveControl = form.TBR9
                    form.TBR9.Text = "3"
                    form.TBRA.Text = "E8"
+                   form.ActiveControl = form.WrAllButton
                    form.WrAllButton.PerformClick()
                    Assert.Equal(CUShort(1000), (CUShort(UI.PartRegister(form, 9) And 7) << 8) + UI.PartRegister(form, 10))
                    Assert.Equal("Values Written to Part...", form.ToolStripStatusText.Text)

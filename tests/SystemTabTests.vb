@@ -130,10 +130,13 @@ Public Class SystemTabTests
     Public Sub WriteAllWritesTheBoxesToThePart()
         UI.Run(Sub()
                    Dim form As Form6950 = UI.StartProgram()
+                   ' The focus moves as clicks move it: into a box, then onto the button.
+                   form.ActiveControl = form.RTextBox
                    form.RTextBox.Text = "2"
                    form.NTextBox.Text = "80"
                    form.M3Box.Text = "12"
                    form.DEL2Box.Text = "7"
+                   form.ActiveControl = form.WrAllSysButton
                    form.WrAllSysButton.PerformClick()
                    Assert.Equal(2, UI.PartRegister(form, 8))
                    Assert.Equal(80, UI.PartRegister(form, 10))
