@@ -115,8 +115,9 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
         ''' PrintAction: to a preview dialog, to the printer, or to PrintFileName.
         ''' </summary>
         Public Sub Print(ByVal printForm As Form, ByVal printFlags As PrintOption)
-            ' The client area as it stands on the screen, children included; a part off the screen
-            ' stays blank.
+            ' The client area as it stands on the screen, children included, once the paints that
+            ' clear a menu or dialog just closed have run; a part off the screen stays blank.
+            Application.DoEvents()
             Dim image As New Bitmap(Math.Max(1, printForm.ClientSize.Width), Math.Max(1, printForm.ClientSize.Height))
             Dim area As New Rectangle(printForm.PointToScreen(Point.Empty), image.Size)
             Dim shown As Rectangle = Rectangle.Intersect(area, Screen.FromControl(printForm).Bounds)
