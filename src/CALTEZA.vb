@@ -243,7 +243,7 @@ Public Class CALTEZA
         ' After the call, numBytes is compared with the expected character count. Any difference
         ' is reported as a comm error and leaves the cache untouched.
         stat = DC590.read590(portHnd, sendString, recString, numBytes, 1)
-        stat = DC590.close590(portHnd)
+        DC590.close590(portHnd)
         'Fill the regs array with the returned values
         If stat <> 0 Or numBytes <> toAddr Then
             'Comm error
@@ -573,7 +573,7 @@ Public Class CALTEZA
         End Get
         Set(ByVal value As Byte)
             pAddr = &HB
-            If value >= 0 And value <= 3 Then
+            If value >= 0 And value <= 1 Then
                 pRegs(pAddr) = putBits(pRegs(pAddr), value, &H4, &H4)
                 If pAutoWrite = True Then pStat = writeRegs(pAddr, pAddr)
             End If
@@ -587,7 +587,7 @@ Public Class CALTEZA
         End Get
         Set(ByVal value As Byte)
             pAddr = &HB
-            If value >= 0 And value <= 3 Then
+            If value >= 0 And value <= 1 Then
                 pRegs(pAddr) = putBits(pRegs(pAddr), value, &H5, &H5)
                 If pAutoWrite = True Then pStat = writeRegs(pAddr, pAddr)
             End If

@@ -703,8 +703,13 @@ Partial Public Class Form6950
         End With
 
         With TdstepCalcBox
-            ' Period of one VCO cycle in ns, e.g. 2500 MHz gives 1000 / 2500 = 0.4 ns.
-            .Text = stringRound(CDec(1000 / CDbl(fvcoMHz)), 5, False, False, False)
+            ' Period of one VCO cycle in ns, e.g. 2500 MHz gives 1000 / 2500 = 0.4 ns. A VCO
+            ' frequency of 0 shows 0, as the step error above does.
+            If fvcoMHz > 0 Then
+                .Text = stringRound(CDec(1000 / CDbl(fvcoMHz)), 5, False, False, False)
+            Else
+                .Text = stringRound(0, 5, False, False, False)
+            End If
         End With
 
         For ii = 0S To 4S

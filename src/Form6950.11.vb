@@ -692,8 +692,9 @@ Partial Public Class Form6950
             ' get ref divider as the amount of division to get from Fref to pfd
             temp = CInt(Int(Fref / Fpfd + 0.5)) 'add 0.5 so error will be less positive; round gives exact value
             divBase = Fref / temp 'use to compute FpfdErr
-            ' A step whose remainder against Fref/R is under 1e-6 MHz counts as exact.
-            If ((Fstep Mod divBase) < 0.000001) Then 'accept multiples as zero error
+            ' A step whose remainder against Fref/R is within 1e-6 MHz of 0 or of Fref/R counts as
+            ' exact, as the floating remainder of an exact multiple can land just below Fref/R.
+            If ((Fstep Mod divBase) < 0.000001) Or (divBase - (Fstep Mod divBase) < 0.000001) Then 'accept multiples as zero error
                 FstepErr = 0.0#
             Else
                 FstepErr = System.Math.Abs(Fstep - divBase)

@@ -453,12 +453,13 @@ Partial Public Class Form6950
             If StrLen > 8 Then
                 hexval = Strings.Right(hexval, 8)
             End If
-            ' Non-hex characters make Convert.ToInt32 throw; nothing here catches it.
+            ' Non-hex characters or empty text make Convert.ToInt32 throw; writeFromRegBox catches it.
             toDec = Convert.ToInt32(hexval, 16)
         Else
             ' Val reads up to the first non-numeric character and empty text gives 0; the fraction
-            ' is floored, so 12.7 gives 12.
-            toDec = CInt(Floor(Val(hexval)))
+            ' is floored, so 12.7 gives 12. Values past the Integer range are held to it first, so
+            ' that they reach the clamp below instead of overflowing CInt.
+            toDec = CInt(limit(Floor(Val(hexval)), Integer.MinValue, Integer.MaxValue))
         End If
 
         ' Any negative result, typed or from 8-digit hex with the top bit set, is replaced by
@@ -516,11 +517,17 @@ Partial Public Class Form6950
             For i = startReg To stopReg
                 .AutoWrite = False
 
-                If HexButton.Checked Then
-                    regVal = toDec(regBoxes.Item(i).Text, True)
-                Else
-                    regVal = toDec(regBoxes.Item(i).Text, False)
-                End If
+                ' Text that is not hex, or no text, in the hex view is rejected: the register keeps
+                ' its value, which the box shows again below.
+                Try
+                    If HexButton.Checked Then
+                        regVal = toDec(regBoxes.Item(i).Text, True)
+                    Else
+                        regVal = toDec(regBoxes.Item(i).Text, False)
+                    End If
+                Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException
+                    regVal = .regs(i)
+                End Try
                 ' A negative entry never reaches the lower branch: toDec has already turned it
                 ' into 2147483647, so it is stored as 255.
                 If regVal > 2 ^ 8 - 1 Then
@@ -1134,7 +1141,7 @@ Partial Public Class Form6950
                                Optional ByVal KeyUpDn As Short = 0)
 
         Dim valOOB As Boolean = False
-        Dim RVal As Integer
+        Dim RVal As Long
 
         With Regs6950
             If Not readBox Then
@@ -1143,7 +1150,7 @@ Partial Public Class Form6950
                 RBoxPress = False
 
             Else
-                RVal = toDec(RTextBox.Text, False) + KeyUpDn
+                RVal = CLng(toDec(RTextBox.Text, False)) + KeyUpDn
                 RVal = Int(limit(RVal, Val(My.Resources.Rmin), Val(My.Resources.Rmax)))
                 .AutoWrite = commPart
                 .R = RVal

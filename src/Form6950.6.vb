@@ -50,7 +50,7 @@ Partial Public Class Form6950
     End Sub
 
     Private Sub updateNTextBox(ByVal readBox As Boolean, ByVal commPart As Boolean, Optional ByVal KeyUpDn As Short = 0)
-        Dim RegVal As Integer
+        Dim RegVal As Long
         With Regs6950
             If Not readBox Then
                 .AutoRead = commPart
@@ -59,7 +59,7 @@ Partial Public Class Form6950
             Else
                 ' Up/Down step from the typed value and the result is clamped to Nmin..Nmax, so
                 ' stepping past a limit leaves the value at that limit.
-                RegVal = toDec(NTextBox.Text, False) + KeyUpDn
+                RegVal = CLng(toDec(NTextBox.Text, False)) + KeyUpDn
                 RegVal = Int(limit(RegVal, Val(My.Resources.Nmin), Val(My.Resources.Nmax)))
 
                 .AutoWrite = commPart
@@ -146,7 +146,7 @@ Partial Public Class Form6950
     Private Sub updateMBox(ByVal readBox As Boolean, ByVal commPart As Boolean, ByVal index As Short, Optional ByVal KeyUpDn As Short = 0)
 
         Dim FLDRV_enabled As Boolean 'True if FLDRV control mode
-        Dim RegVal As Integer
+        Dim RegVal As Long
         With Regs6950
             .AutoRead = False
             ' FLDRV_enabled is read with AutoRead off, from the mode bits SyncMD, SYNC_EN, RDIVOUT
@@ -168,7 +168,7 @@ Partial Public Class Form6950
             Else
                 ' The typed value plus any arrow step is clamped before CByte, which would throw
                 ' outside 0..255.
-                RegVal = toDec(MBoxes(index).Text, False) + KeyUpDn
+                RegVal = CLng(toDec(MBoxes(index).Text, False)) + KeyUpDn
                 .AutoRead = False
                 If FLDRV_enabled Then RegVal = Int(limit(RegVal, Val(My.Resources.Mmin), 8)) Else RegVal = Int(limit(RegVal, Val(My.Resources.Mmin), Val(My.Resources.Mmax)))
                 .AutoWrite = commPart
@@ -226,7 +226,7 @@ Partial Public Class Form6950
 
     Private Sub updateDELBox(ByVal readBox As Boolean, ByVal commPart As Boolean, ByVal index As Short, Optional ByVal KeyUpDn As Short = 0)
 
-        Dim RegVal As Integer
+        Dim RegVal As Long
         With Regs6950
             If Not readBox Then
                 .AutoRead = commPart
@@ -235,7 +235,7 @@ Partial Public Class Form6950
             Else
                 ' The value is clamped to DELmin..DELmax before CByte, which would throw outside
                 ' 0..255.
-                RegVal = toDec(DELBoxes(index).Text, False) + KeyUpDn
+                RegVal = CLng(toDec(DELBoxes(index).Text, False)) + KeyUpDn
                 RegVal = Int(limit(RegVal, Val(My.Resources.DELmin), Val(My.Resources.DELmax)))
                 .AutoWrite = commPart
                 .DEL(index) = CByte(RegVal)
@@ -422,6 +422,7 @@ Partial Public Class Form6950
                 updateSLVINxBox(False, sendIndex)
                 updateMBox(False, False, sendIndex)
                 updateDELBox(False, False, sendIndex)
+                updateFreqsVal()
                 updateCommBox()
             End If
         End With
@@ -642,6 +643,7 @@ Partial Public Class Form6950
                     updateMBox(False, False, index)
                     updateDELBox(False, False, index)
                 Next
+                updateFreqsVal()
             End If
         End With
 

@@ -599,7 +599,7 @@ Partial Public Class Form6950
             If mid Then
                 str = ToolTipCP.GetToolTip(CPMIDBox)
                 ToolTipCPActive.Show(str, CPMIDBox, 20, -100, 5000)
-                If rst Or up Or dn Or pdSYNC Then
+                If rst Or up Or dn Or pdSYNC Or resAny Then
                     Threading.Thread.Sleep(400)
                 End If
             Else

@@ -153,7 +153,7 @@ Public Module settings
 
                     ' Loop through all fields in the file. 
                     While Not .EndOfData
-                        If Shortcount > 1998 Then
+                        If Shortcount > 1999 Then
                             MsgBox("Number of points exceeds 2000." & vbCrLf _
                                 & "Import terminated.")
                             MyReader.Close()
@@ -361,6 +361,7 @@ Public Module settings
             Try
 
                 FileStream = DirectCast(form.OpenFile(), System.IO.FileStream)
+                formatter.Binder = New settingsBinder
                 settings = DirectCast(formatter.Deserialize(FileStream), settingsClass)
 
                 ' Handle entries with legacy deserialization structures
@@ -457,6 +458,26 @@ Public Module settings
             End Try
         End If
     End Sub
+
+    ''' <summary>
+    ''' A settings file may hold only what saveSettingsToFile writes: the settings classes and the
+    ''' fonts, colours and dash styles they are made of. Any other type is refused, so a file from
+    ''' elsewhere cannot make the formatter build objects of its choosing.
+    ''' </summary>
+    Private Class settingsBinder
+        Inherits System.Runtime.Serialization.SerializationBinder
+
+        Private Shared ReadOnly allowed() As Type = {GetType(settingsClass), GetType(oscSettings), GetType(filtSettings),
+            GetType(plotting.plotData), GetType(Font), GetType(FontStyle), GetType(GraphicsUnit), GetType(Color),
+            GetType(System.Windows.Forms.DataVisualization.Charting.ChartDashStyle)}
+
+        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+            For Each t As Type In allowed
+                If t.FullName = typeName And t.Assembly.GetName().Name = New System.Reflection.AssemblyName(assemblyName).Name Then Return t
+            Next
+            Throw New System.Runtime.Serialization.SerializationException("Not a settings file type: " & typeName)
+        End Function
+    End Class
 
     '******************************************* settingsClass *************************************************
     '***********************************************************************************************************
@@ -625,6 +646,7 @@ Public Module settings
             Set(ByVal value As Decimal)
                 If value <> pFstepMHz Then
                     pFstepMHz = value
+                    pInputsChanged = True
                 End If
             End Set
         End Property

@@ -218,6 +218,7 @@ Public Module plotting
         Dim rdivData As plotData = Nothing
         Dim vcoDiv0, vcoDiv1 As Integer
         Dim delays(4) As Integer
+        Dim divides(4) As Integer     ' The divides plotted: settings' M, with FlDrv outputs capped at 8
         Dim flDelay As Integer
         Dim i As Short
         Dim lastX As Double
@@ -287,6 +288,7 @@ Public Module plotting
             End If
 
             For i = 0 To 4
+                divides(i) = CInt(settings(i))
                 If Not .MpoweredDown(i) Then
                     If .RDIVOUT > 0 And i = 4 Then
                         ' Converts half the R-div cycle into VCO ticks so the x span covers it
@@ -301,13 +303,12 @@ Public Module plotting
                         End If
                         If Not rdivSynced AndAlso .FlDrv(i) > 0 Then
                             numFlDrv = numFlDrv + 1S
-                            ' Caps the divide at 8 inside settings itself, so 7 * divide is at
-                            ' most 56. Later reads of settings(i), here and by the caller, see the
-                            ' capped value.
-                            If settings(i) > 8 Then
-                                settings(i) = 8
+                            ' Caps the plotted divide at 8, so 7 * divide is at most 56. The
+                            ' design's own M in settings is left as it is.
+                            If divides(i) > 8 Then
+                                divides(i) = 8
                             End If
-                            tmp = CInt(7 * settings(i))
+                            tmp = CInt(7 * divides(i))
                             If tmp > flDelay Then
                                 flDelay = tmp
                             End If
@@ -345,7 +346,7 @@ Public Module plotting
                             ' Delays are in VCO periods, since genYsquiggle shifts by two ticks
                             ' per unit. FlDrv outputs count back from flDelay by 7 per divide; the
                             ' others add DEL.
-                            delays(i) = CInt(flDelay - 7 * settings(i))
+                            delays(i) = CInt(flDelay - 7 * divides(i))
                         Else
                             delays(i) = .DEL(i) + flDelay
                         End If
@@ -415,7 +416,7 @@ Public Module plotting
         ' initTimePlot takes the y maximum from the last row.
         For i = 4 To 0 Step -1
             If Not (settings.MpoweredDown(i) Or settings.RDIVOUT > 0 And i = 4) Then
-                div0 = CInt(settings(i))
+                div0 = divides(i)
                 div1 = div0
                 If settings.SyncEn(i) = 0 Then
                     funcs.genYsquiggle(data, False, CShort(div0), CShort(div1), 0, seriesIdx)
@@ -876,7 +877,7 @@ Public Module plotting
                     If pImag = 0 Then
                         Return Atan(1)
                     Else
-                        Return Atan(pImag / 1.0E+20)
+                        Return Atan(pImag / 1.0E-20)
                     End If
                 Else
                     Return Atan(pImag / pReal)
@@ -894,7 +895,7 @@ Public Module plotting
                     If pImag = 0 Then
                         Return 57.29577951308232 * Atan(0)
                     Else
-                        Return 57.29577951308232 * Atan(pImag / 1.0E+20)
+                        Return 57.29577951308232 * Atan(pImag / 1.0E-20)
                     End If
                 Else
                     Return 57.29577951308232 * Atan(pImag / pReal)

@@ -64,6 +64,21 @@ Public Class CALTEZATests
     End Sub
 
     <Fact>
+    Public Sub OneBitFiltersTakeNoValueAboveOneAndLeaveTheirNeighbours()
+        Dim part As New CALTEZA
+        part.AutoWrite = True
+        part.FILTR = 1
+        part.FILTV = 0
+        part.SyncMD = 0
+        part.FILTR = 2
+        part.FILTV = 3
+        part.AutoRead = True
+        Assert.Equal(CByte(1), part.FILTR)
+        Assert.Equal(CByte(0), part.FILTV)
+        Assert.Equal(CByte(0), part.SyncMD)
+    End Sub
+
+    <Fact>
     Public Sub WithCommsDisabledNothingIsSent()
         Dim part As New CALTEZA
         part.AutoWrite = True

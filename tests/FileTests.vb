@@ -10,6 +10,15 @@ Public Class FileTests
         Return Path.Combine(Path.GetTempPath(), name & Guid.NewGuid().ToString("N") & ".txt")
     End Function
 
+    ''' <summary>
+    ''' Writes an object to a file as saveSettingsToFile writes the settings.
+    ''' </summary>
+    Private Sub writeFile(ByVal fileName As String, ByVal content As Object)
+        Using stream As New FileStream(fileName, FileMode.Create)
+            Call New BinaryFormatter().Serialize(stream, content)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub SavedSettingsLoadTheSameDesignAndWriteTheSameRegisters()
         Dim settingsFile As String = tempFile("caltezaSettings")
@@ -40,15 +49,55 @@ Public Class FileTests
         UI.Run(Sub()
                    Dim form As Form6950 = UI.StartProgram()
                    form.settings.msgStrings = {"Use a 10 MHz reference.", "Check the VCO supply."}
-                   Using stream As New FileStream(settingsFile, FileMode.Create)
-                       Call New BinaryFormatter().Serialize(stream, form.settings)
-                   End Using
+                   writeFile(settingsFile, form.settings)
                    form.OpenFileDialog1_FileOk(Nothing, Nothing, settingsFile)
                    Dim messages As msgForm = Global.CALTEZA.My.MyProject.Forms.msgForm
                    Assert.True(messages.Visible)
                    Assert.Equal({"Use a 10 MHz reference.", "Check the VCO supply."}, messages.setFileMsgTextBox.Lines)
                    messages.OK_Button.PerformClick()
                    Assert.False(messages.Visible)
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' An object of another kind, which notes when a formatter builds it.
+    ''' </summary>
+    <Serializable>
+    Public Class OtherObject
+        Public Shared Built As Boolean
+
+        <System.Runtime.Serialization.OnDeserialized>
+        Private Sub deserialized(ByVal context As System.Runtime.Serialization.StreamingContext)
+            Built = True
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub AFileHoldingAnotherKindOfObjectIsRefusedUnbuilt()
+        Dim otherFile As String = tempFile("caltezaOther")
+        writeFile(otherFile, New OtherObject)
+        OtherObject.Built = False
+        UI.Run(Sub()
+                   Dim form As Form6950 = UI.StartProgram()
+                   Dim before As settings.settingsClass = form.settings
+                   form.OpenFileDialog1_FileOk(Nothing, Nothing, otherFile)
+                   Assert.False(OtherObject.Built)
+                   Assert.Contains("Unable to open file for reading...", UI.Messages)
+                   Assert.Same(before, form.settings)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AFileWhoseReferenceIsZeroLoads()
+        Dim settingsFile As String = tempFile("caltezaNoReference")
+        UI.Run(Sub()
+                   Dim form As Form6950 = UI.StartProgram()
+                   form.MainTabControl.SelectedTab = form.LoopTabPage
+                   form.settings.FrefMHz = 0
+                   writeFile(settingsFile, form.settings)
+                   form.OpenFileDialog1_FileOk(Nothing, Nothing, settingsFile)
+                   Assert.Equal(0D, form.settings.CalcFvcoMHz)
+                   Assert.Equal("0.0000", form.TdstepCalcBox.Text)
                End Sub)
     End Sub
 

@@ -63,9 +63,15 @@ Public Class RegisterTabTests
                    Dim form As Form6950 = UI.StartProgram()
                    form.MainTabControl.SelectedTab = form.RegisterTabPage
                    form.RdAllButton.PerformClick()
-                   form.TBR6.Text = "XYZ"
-                   Assert.Throws(Of FormatException)(Sub() form.Wr06Button.PerformClick())
-                   Assert.Equal(0, UI.PartRegister(form, 6))
+                   form.TBR6.Text = "5A"
+                   form.Wr06Button.PerformClick()
+                   ' Text that is not hex, or none, is refused and the box shows the register again.
+                   For Each text As String In {"XYZ", ""}
+                       form.TBR6.Text = text
+                       form.Wr06Button.PerformClick()
+                       Assert.Equal("5A", form.TBR6.Text)
+                       Assert.Equal(&H5A, UI.PartRegister(form, 6))
+                   Next
                End Sub)
     End Sub
 

@@ -132,6 +132,21 @@ Public Class SimulationTests
     End Sub
 
     <Fact>
+    Public Sub TheTimePlotKeepsTheDividerOfAnFldrvOutput()
+        UI.Run(Sub()
+                   Dim form As Form6950 = UI.StartProgram()
+                   form.MainTabControl.SelectedTab = form.LoopTabPage
+                   form.LoopDesignSimTab.SelectedTab = form.DesignTabPage
+                   form.Sync2DsgnBox.SelectedIndex = 2
+                   form.M2DsgnBox.Text = "10"
+                   UI.Raise(form.M2DsgnBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                   form.LoopDesignSimTab.SelectedTab = form.ScopeTabPage
+                   form.plotTimeButton.PerformClick()
+                   Assert.Equal(CUInt(10), form.settings.M(2))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ThePlotsAreCopiedToTheClipboard()
         UI.Run(Sub()
                    Dim form As Form6950 = startOnSimulationTab()
