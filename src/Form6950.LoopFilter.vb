@@ -1,4 +1,3 @@
-Imports CALTEZA.settingsClass.modeValues
 Imports System.Math
 Imports System.Convert
 

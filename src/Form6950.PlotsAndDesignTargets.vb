@@ -2,9 +2,6 @@ Imports System.Math
 Imports System.Drawing.Drawing2D
 Imports System.Drawing.Printing
 Imports System.Windows.Forms.DataVisualization.Charting
-Imports CALTEZA.RegPropAttributeClass
-Imports PLLCalcs.RegClass
-Imports PLLCalcs.PLLdesigns
 Imports System.Runtime.InteropServices
 
 

@@ -1,6 +1,4 @@
-Imports settings
-Imports System.runtime.InteropServices
-Imports dllloader
+Imports System.Runtime.InteropServices
 
 Partial Public Class Form6950
     Inherits System.Windows.Forms.Form

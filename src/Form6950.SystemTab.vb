@@ -1,8 +1,4 @@
-Imports CALTEZA.CALTEZAClass
-Imports CALTEZA.Convert
-Imports CALTEZA.General
 Imports CALTEZA.deviceConstants
-Imports CALTEZA.deviceVariables
 Imports System.Windows.Forms.DataVisualization.Charting
 
 Partial Public Class Form6950
