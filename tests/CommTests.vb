@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 3 and 4: communication on and off, and the choice of the controller.
+''' Communication on and off, and the choice of the controller.
 ''' </summary>
 Public Class CommTests
 

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Runtime.Serialization.Formatters.Binary
 
 ''' <summary>
-''' Jobs 19 and 20: settings saved to a file and loaded from it, and the registers exported.
+''' Settings saved to a file and loaded from it, and the registers exported.
 ''' </summary>
 Public Class FileTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 23 and 24: the About box, and the guide, help file and updater, which are not shipped.
+''' The About box, and the guide, help file and updater, which are not shipped.
 ''' </summary>
 Public Class HelpTests
 

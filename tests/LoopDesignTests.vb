@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 11 to 14: the Loop Design tab's targets, Suggest, the loop filter design, the calculated
+''' The Loop Design tab's targets, Suggest, the loop filter design, the calculated
 ''' frequencies and the Options menu.
 ''' </summary>
 Public Class LoopDesignTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 21: print options, print preview and printing the form, on CUPS' PDF printer.
+''' Print options, print preview and printing the form, on CUPS' PDF printer.
 ''' </summary>
 Public Class PrintTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 9 and 10: the Registers tab reads and writes whole registers and single bits.
+''' The Registers tab reads and writes whole registers and single bits.
 ''' </summary>
 Public Class RegisterTabTests
 

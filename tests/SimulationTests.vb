@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Windows.Forms.DataVisualization.Charting
 
 ''' <summary>
-''' Jobs 15 to 18: the noise and loop plots with their settings, the time plot with its cursors,
+''' The noise and loop plots with their settings, the time plot with its cursors,
 ''' copying the plots, and importing and exporting noise.
 ''' </summary>
 Public Class SimulationTests

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Jobs 1 and 2: the start looks for the driver, the controller and the board, says what it found,
+''' The start looks for the driver, the controller and the board, says what it found,
 ''' and loads a settings file named on the command line.
 ''' </summary>
 Public Class StartTests

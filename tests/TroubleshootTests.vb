@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 22: Help > Troubleshoot opens the dialog, and its Start runs the checks.
+''' Help > Troubleshoot opens the dialog, and its Start runs the checks.
 ''' </summary>
 Public Class TroubleshootTests
 
