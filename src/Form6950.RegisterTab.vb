@@ -463,9 +463,9 @@ Partial Public Class Form6950
         End If
 
         ' Any negative result, typed or from 8-digit hex with the top bit set, is replaced by
-        ' 2147483647, so callers that clamp see the maximum rather than a negative.
-        If (toDec > 2147483647) Or (toDec < 0) Then
-            toDec = 2147483647
+        ' Integer.MaxValue, so callers that clamp see the maximum rather than a negative.
+        If (toDec > Integer.MaxValue) Or (toDec < 0) Then
+            toDec = Integer.MaxValue
         End If
     End Function
 
@@ -529,9 +529,9 @@ Partial Public Class Form6950
                     regVal = .regs(i)
                 End Try
                 ' A negative entry never reaches the lower branch: toDec has already turned it
-                ' into 2147483647, so it is stored as 255.
-                If regVal > 2 ^ 8 - 1 Then
-                    regVal = 2 ^ 8 - 1
+                ' into Integer.MaxValue, so it is stored as 255.
+                If regVal > Byte.MaxValue Then
+                    regVal = Byte.MaxValue
                 ElseIf regVal < 0 Then
                     regVal = 0
                 End If
@@ -550,26 +550,23 @@ Partial Public Class Form6950
 
     ''' <summary>
     ''' Paints the eight bit boxes of one register, bit 0 first, at indices 8*reg to 8*reg+7. A set
-    ''' bit gets Ivory and a clear bit BurlyWood, whatever the variable names say.
+    ''' bit gets Ivory and a clear bit BurlyWood.
     ''' </summary>
     Private Sub updateBitBox(ByVal reg As Byte,
                              ByVal byteVal As Byte)
 
         Dim boxNum As Integer
-        Dim Off As Color = Color.Ivory
-        Dim On_Renamed As Color = Color.BurlyWood
-        Dim j As Color = Color.Black
+        Dim setBitColor As Color = Color.Ivory
+        Dim clearBitColor As Color = Color.BurlyWood
         Dim i As Byte
-        Dim OneByte As Byte
-        OneByte = 1
         For i = 0 To 7
             boxNum = 8 * reg + i
             With bitBoxes.Item(boxNum)
 
-                If (byteVal And OneByte) = 1 Then
-                    .BackColor = Off
+                If (byteVal And 1) = 1 Then
+                    .BackColor = setBitColor
                 Else
-                    .BackColor = On_Renamed
+                    .BackColor = clearBitColor
                 End If
             End With
             ' Shifting brings the next bit into position 0 for the test above.
@@ -749,7 +746,7 @@ Partial Public Class Form6950
 
         Dim reg As Short
         Dim bitVal As Boolean
-        reg = CInt(toDec(Mid(BoxName, 3, 2), True))
+        reg = toDec(Mid(BoxName, 3, 2), True)
 
         Dim bitNum As Short
         bitNum = CInt(Val(Mid(BoxName, 5, 1)))
@@ -762,11 +759,11 @@ Partial Public Class Form6950
         With Regs6950
             .AutoRead = False
             .AutoWrite = True
-            byteVal = CByte(.regs(reg))
+            byteVal = .regs(reg)
 
             ' Bit is 1 when the bit is currently set, so bitVal True means it is clear and is
             ' about to be set.
-            Bit = CByte(byteVal >> (bitNum And 7)) And 1
+            Bit = (byteVal >> (bitNum And 7)) And 1
             bitVal = (Bit = 0)
 
             If bitVal Then
@@ -830,11 +827,11 @@ Partial Public Class Form6950
                                       Wr13Button.Click, Wr14Button.Click,
                                       Wr15Button.Click
 
-        Dim rdBtn As Button
-        rdBtn = CType(sender, Button)
+        Dim wrBtn As Button
+        wrBtn = CType(sender, Button)
 
         Dim BoxName As String
-        BoxName = rdBtn.Name
+        BoxName = wrBtn.Name
 
         Dim regNum As Byte
         regNum = Convert.ToByte(Mid(BoxName, 3, 2), 16)
@@ -892,13 +889,13 @@ Partial Public Class Form6950
     ''' </summary>
     Public Function parseDbl(ByRef txt As String) As Double
 
-        Dim ttdouble As Double
+        Dim parsed As Double
 
-        If Not Double.TryParse(Trim(txt), ttdouble) Then
-            ttdouble = 0
+        If Not Double.TryParse(Trim(txt), parsed) Then
+            parsed = 0
         End If
 
-        Return ttdouble
+        Return parsed
 
     End Function
 
@@ -935,18 +932,18 @@ Partial Public Class Form6950
     ''' </summary>
     Public Function parseTextLimit(ByRef txt As String, lowVal As Double, highVal As Double) As Double
 
-        Dim ttdouble As Double
+        Dim parsed As Double
 
-        If Not Double.TryParse(Trim(txt), ttdouble) Then
-            ttdouble = 0
+        If Not Double.TryParse(Trim(txt), parsed) Then
+            parsed = 0
         End If
 
-        If ttdouble < lowVal Then
+        If parsed < lowVal Then
             Return lowVal
-        ElseIf ttdouble > highVal Then
+        ElseIf parsed > highVal Then
             Return highVal
         Else
-            Return ttdouble
+            Return parsed
         End If
 
     End Function
@@ -980,18 +977,18 @@ Partial Public Class Form6950
                                 Optional commas As Boolean = False) As String
 
         Dim intDigits As Short
-        Dim numDemicals As Double
+        Dim magnitude As Double
         Dim numR As Decimal
         Dim trunc As Short
         If fracRound = True Then
             trunc = displayDigits
         Else
-            numDemicals = Math.Abs(number)
-            If numDemicals < 10 Then
+            magnitude = Math.Abs(number)
+            If magnitude < 10 Then
                 intDigits = 0
                 trunc = displayDigits - 1
             Else
-                intDigits = CShort(Math.Floor(Math.Log10(numDemicals) + 1))
+                intDigits = CShort(Math.Floor(Math.Log10(magnitude) + 1))
                 If intDigits >= displayDigits Then
                     trunc = 0
                 Else
@@ -1134,7 +1131,7 @@ Partial Public Class Form6950
     ''' <summary>
     ''' readBox False shows R as held by Regs6950 and clears RBoxPress, since the box then matches.
     ''' readBox True parses decimal (a leading x or h still forces hex), steps by KeyUpDn and clamps
-    ''' to Rmin..Rmax. A negative entry becomes 2147483647 in toDec and so clamps to Rmax.
+    ''' to Rmin..Rmax. A negative entry becomes Integer.MaxValue in toDec and so clamps to Rmax.
     ''' </summary>
     Private Sub updateRTextBox(ByVal readBox As Boolean,
                                ByVal commPart As Boolean,

@@ -2,7 +2,7 @@ Partial Public Class Form6950
     Inherits System.Windows.Forms.Form
 #Region "CP"
     Private Sub updateCPBox(ByVal readPart As Boolean)
-        Dim tempByte As Byte
+        Dim cpCode As Byte
 
         ' The last entry of CPList is the label for any code that has no entry of its own, so only
         ' indices below knownCodes are real codes. With a 9-entry list, knownCodes is 8: codes 0
@@ -16,14 +16,14 @@ Partial Public Class Form6950
             ' CPBox holds either the known codes alone or those plus the extra entry at the end.
             ' The extra entry is added only while an unknown code is shown and is removed once a
             ' known code is read back.
-            tempByte = .CP()
+            cpCode = .CP()
 
             'if it's a known value, select it
-            If tempByte < knownCodes Then
+            If cpCode < knownCodes Then
                 'if extra code in box and this code is known, remove the extra code
                 If CPBox.Items.Count = dC.CPList.Length() Then CPBox.Items.RemoveAt(knownCodes)
                 'select this known code
-                CPBox.Text = dC.CPList(tempByte)
+                CPBox.Text = dC.CPList(cpCode)
             Else
                 'if extra code not in box and this code is unknown, add it
                 If CPBox.Items.Count < dC.CPList.Length() Then CPBox.Items.Add(dC.CPList(knownCodes))
@@ -559,11 +559,11 @@ Partial Public Class Form6950
         If settings.EnAlerts = False Then Exit Sub
 
         Dim activateThisBox As Boolean
-        Dim all As Boolean
+        Dim cpAny As Boolean
         Dim rst, mid As Boolean
         Dim up, dn As Boolean
-        Dim pdSYNC, pdSys As Boolean
-        Dim resSys, resReg As Boolean
+        Dim pdAny, pdPll As Boolean
+        Dim resetR, resetN As Boolean
         Dim resAny As Boolean
         Dim str As String
 
@@ -575,20 +575,20 @@ Partial Public Class Form6950
             mid = CBool(.CPmid)
             up = CBool(.CPup)
             dn = CBool(.CPdn)
-            pdSYNC = CBool(.PDALL)
-            pdSys = CBool(.PDPLL)
+            pdAny = CBool(.PDALL)
+            pdPll = CBool(.PDPLL)
 
-            resReg = CBool(.RESET_N)
-            resSys = CBool(.RESET_R)
+            resetN = CBool(.RESET_N)
+            resetR = CBool(.RESET_R)
 
         End With
 
-        all = mid Or rst Or up Or dn
-        ' pdSYNC is reused here to mean that either PDALL or PDPLL is set.
-        pdSYNC = pdSYNC Or pdSys
-        resAny = resReg Or resSys
+        cpAny = mid Or rst Or up Or dn
+        ' pdAny starts as PDALL alone and from here means that either PDALL or PDPLL is set.
+        pdAny = pdAny Or pdPll
+        resAny = resetN Or resetR
 
-        activateThisBox = all Or pdSYNC Or resAny
+        activateThisBox = cpAny Or pdAny Or resAny
 
         ' A tooltip is shown for each active alert in a fixed order. The 400 ms pause is taken
         ' only when a later tooltip in the list will also be shown, so the popups appear one after
@@ -599,7 +599,7 @@ Partial Public Class Form6950
             If mid Then
                 str = ToolTipCP.GetToolTip(CPMIDBox)
                 ToolTipCPActive.Show(str, CPMIDBox, 20, -100, 5000)
-                If rst Or up Or dn Or pdSYNC Or resAny Then
+                If rst Or up Or dn Or pdAny Or resAny Then
                     Threading.Thread.Sleep(400)
                 End If
             Else
@@ -609,7 +609,7 @@ Partial Public Class Form6950
             If rst Then
                 str = ToolTipCP.GetToolTip(CPRSTBox)
                 ToolTipCPActive.Show(str, CPRSTBox, 20, -85, 4000)
-                If up Or dn Or pdSYNC Or resAny Then
+                If up Or dn Or pdAny Or resAny Then
                     Threading.Thread.Sleep(400)
                 End If
             Else
@@ -619,7 +619,7 @@ Partial Public Class Form6950
             If up Then
                 str = ToolTipCP.GetToolTip(CPUPBox)
                 ToolTipCPActive.Show(str, CPUPBox, 20, -85, 4000)
-                If dn Or pdSYNC Or resAny Then
+                If dn Or pdAny Or resAny Then
                     Threading.Thread.Sleep(400)
                 End If
             Else
@@ -629,34 +629,34 @@ Partial Public Class Form6950
             If dn Then
                 str = ToolTipCP.GetToolTip(CPDNBox)
                 ToolTipCPActive.Show(str, CPDNBox, 20, -85, 4000)
-                If pdSYNC Or resAny Then
+                If pdAny Or resAny Then
                     Threading.Thread.Sleep(400)
                 End If
             Else
                 ToolTipCPActive.SetToolTip(CPDNBox, "")
             End If
 
-            If resReg Then
+            If resetN Then
                 str = ToolTipCP.GetToolTip(RESET_NBox)
                 ToolTipCPActive.Show(str, RESET_NBox, 20, -85, 4000)
-                If pdSYNC Or resSys Then
+                If pdAny Or resetR Then
                     Threading.Thread.Sleep(400)
                 End If
             Else
                 ToolTipCPActive.SetToolTip(RESET_NBox, "")
             End If
 
-            If resSys Then
+            If resetR Then
                 str = ToolTipCP.GetToolTip(RESET_RBox)
                 ToolTipCPActive.Show(str, RESET_RBox, 20, -85, 4000)
-                If pdSYNC Then
+                If pdAny Then
                     Threading.Thread.Sleep(400)
                 End If
             Else
                 ToolTipCPActive.SetToolTip(RESET_RBox, "")
             End If
 
-            If pdSYNC Then
+            If pdAny Then
                 str = ToolTipCP.GetToolTip(PowerGroupBox)
                 ToolTipCPActive.Show(str, PowerGroupBox, 20, -85, 5000)
             Else
@@ -669,13 +669,13 @@ Partial Public Class Form6950
     End Sub
 
     Private Sub updatePartBox(ByVal readPart As Boolean)
-        Dim pt As Int16
+        Dim partCode As Int16
         With Regs6950
             .AutoRead = readPart
-            pt = .PART
+            partCode = .PART
             ' Any part value other than dC.PARTNUM is shown as unknown rather than as a wrong part
             ' name.
-            If pt = dC.PARTNUM Then
+            If partCode = dC.PARTNUM Then
                 ToolStripPartLabel.Text = dC.PARTID
             Else
                 ToolStripPartLabel.Text = "(unknown)"
@@ -932,7 +932,7 @@ Partial Public Class Form6950
     ' each handler below does its work only when its page is entered after another.
     Private enteredPage As TabPage
 
-    Private Sub RegisterTabPag_Enter(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Private Sub RegisterTabPage_Enter(ByVal sender As Object, ByVal e As System.EventArgs) _
                                                              Handles RegisterTabPage.Enter
         If enteredPage Is RegisterTabPage Then Exit Sub
         enteredPage = RegisterTabPage

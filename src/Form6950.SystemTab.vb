@@ -251,8 +251,8 @@ Partial Public Class Form6950
         'sub updates frequencies of this form that depend on the register values but don't themselves correspond directly to any register
         'ie Fpfd, Fvco and Frfi
 
-        Dim FpeclMax As Long 'max pecl osctillation freq
-        Dim FcmosMax As Long 'max cmos or lvds osctillation freq
+        Dim FpeclMax As Long 'max pecl oscillation freq
+        Dim FcmosMax As Long 'max cmos or lvds oscillation freq
 
         Dim Frfi(4) As Decimal 'Individual RFi frequencies in MHz
         Dim Fref As Decimal 'reference frequency
@@ -262,11 +262,11 @@ Partial Public Class Form6950
         Dim index As Short
         Dim fText As String = vbNullString
 
-        Dim FontVar1 As Font
-        Dim FontVar2 As Font
+        Dim highlightFont As Font
+        Dim normalFont As Font
 
-        FontVar1 = New System.Drawing.Font(RefTextBox.Font, FontStyle.Regular)
-        FontVar2 = New System.Drawing.Font(RefTextBox.Font, FontStyle.Regular)
+        highlightFont = New System.Drawing.Font(RefTextBox.Font, FontStyle.Regular)
+        normalFont = New System.Drawing.Font(RefTextBox.Font, FontStyle.Regular)
 
         Fref = parseDec(Trim(RefTextBox.Text))
 
@@ -300,7 +300,7 @@ Partial Public Class Form6950
 
         With VCOTextBox
             .Text = stringRound(Fvco, 3, True, True, False)
-            If oobTest(Fvco, settings.VCOparams.FreqMinMHz, settings.VCOparams.FreqMaxMHz) Then .ForeColor = Color.Red : .Font = FontVar1 Else .ForeColor = Color.Black : .Font = FontVar2
+            If oobTest(Fvco, settings.VCOparams.FreqMinMHz, settings.VCOparams.FreqMaxMHz) Then .ForeColor = Color.Red : .Font = highlightFont Else .ForeColor = Color.Black : .Font = normalFont
         End With
 
         FpeclMax = Val(My.Resources.FpeclMax)
@@ -318,11 +318,11 @@ Partial Public Class Form6950
                 ' only, PD_OUT shows the frequency prefixed "PD", and only running outputs are
                 ' coloured by range.
                 If Regs6950.PDALL > 0 Or Regs6950.PD_DIV(index) > 0 Then
-                    .ForeColor = Color.Blue : .Font = FontVar1 : .Text = "PwrDwn"
+                    .ForeColor = Color.Blue : .Font = highlightFont : .Text = "PwrDwn"
                 ElseIf Regs6950.PD_OUT(index) > 0 Then
-                    .ForeColor = Color.MediumOrchid : .Font = FontVar1 : .Text = "PD" & stringRound(Frfi(index), 5, False, True, False)
+                    .ForeColor = Color.MediumOrchid : .Font = highlightFont : .Text = "PD" & stringRound(Frfi(index), 5, False, True, False)
                 Else
-                    If oobTest(CDec(Frfi(index)), 0.01, FpeclMax) Then .ForeColor = Color.Red : .Font = FontVar1 Else .ForeColor = Color.Black : .Font = FontVar2
+                    If oobTest(Frfi(index), 0.01, FpeclMax) Then .ForeColor = Color.Red : .Font = highlightFont Else .ForeColor = Color.Black : .Font = normalFont
                 End If
             End With
         Next
@@ -333,9 +333,9 @@ Partial Public Class Form6950
 
         ' The range test uses Fpfd in MHz, so it has to run before the kHz scaling below. For
         ' example, 0.5 MHz is tested as 0.5 and then shown as 500.000 kHz.
-        If oobTest(CDec(Fpfd), Val(My.Resources.FpfdMin), Val(My.Resources.FpfdMax)) Then FpfdTextBox.ForeColor = Color.Red : FpfdTextBox.Font = FontVar1 Else FpfdTextBox.ForeColor = Color.Black : FpfdTextBox.Font = FontVar2
+        If oobTest(Fpfd, Val(My.Resources.FpfdMin), Val(My.Resources.FpfdMax)) Then FpfdTextBox.ForeColor = Color.Red : FpfdTextBox.Font = highlightFont Else FpfdTextBox.ForeColor = Color.Black : FpfdTextBox.Font = normalFont
 
-        If CDbl(Fpfd) < 1 Then
+        If Fpfd < 1 Then
             Fpfd = Fpfd * 1000
             FpfdLabel.Text = "kHz"
         Else
