@@ -21,7 +21,6 @@ Partial Public Class Form6950
     ''' string and 3 px per space give 10 spaces per side, or 5 with center.
     ''' </summary>
     Private Function justifyStr(ByVal srcStr As String, ByVal font As Font, ByVal pixSize As Integer, Optional ByVal center As Boolean = False) As String
-        Dim spc As String = "  "
         Static mPixelsPerSpace As Single
         Dim excessCount As Single
 
@@ -34,8 +33,8 @@ Partial Public Class Form6950
         'get the avg pixels per white space by measuring both a single space and two.
         mPixelsPerSpace = g.MeasureString("  !", font).Width - g.MeasureString(" !", font).Width
 
-        Dim mPixelsStr As Single = g.MeasureString(srcStr, font).Width
-        excessCount = (pixSize - mPixelsStr) / mPixelsPerSpace
+        Dim srcPixels As Single = g.MeasureString(srcStr, font).Width
+        excessCount = (pixSize - srcPixels) / mPixelsPerSpace
         If center = True Then excessCount = excessCount / 2
         If excessCount >= 1 Then
             ' CInt rounds to the nearest whole space count.
@@ -65,7 +64,7 @@ Partial Public Class Form6950
 #Region "F4SEL Dsgn Box"
     Private Sub F4SelDsgnBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles F4SelDsgnBox.SelectedIndexChanged
         If SuspendEvents Then Exit Sub
-        updateF4SelDsngBox()
+        updateF4SelDsgnBox()
         updateSyncOut4GroupBox()
         updateOutputPlotListBox(True, Nothing)
         ' The output 4 design box is only refreshed when OutputDsgnSel is 2.
@@ -74,7 +73,7 @@ Partial Public Class Form6950
         End If
     End Sub
 
-    Private Sub updateF4SelDsngBox(Optional ByVal getSetting As Boolean = False)
+    Private Sub updateF4SelDsgnBox(Optional ByVal getSetting As Boolean = False)
         If getSetting = True Then
             F4SelDsgnBox.SelectedIndex = settings.LVCMS
         Else
@@ -101,7 +100,7 @@ Partial Public Class Form6950
         updateFstepDsgnBox(True)
         updateFvcoDsgnBox(True)
         updateBWDsgnBox(True)
-        updateF4SelDsngBox(True)
+        updateF4SelDsgnBox(True)
         updateOutputsDsgnBox(True)
         updateFoutDsgnBoxes(True)
         Regs6950.AutoRead = False
@@ -145,21 +144,21 @@ Partial Public Class Form6950
     ''' typed text.
     ''' </summary>
     Private Sub updateKvcoMinDsgnBox(Optional ByVal part As Short = -1)
-        Dim Val As Double
+        Dim dVal As Double
         With KvcoMinDsgnBox
             If part > -1 Then
-                Val = settings.VCOparams.KvcoMin
+                dVal = settings.VCOparams.KvcoMin
             Else
-                Val = parseTextLimit(.Text, 0.0001, 9999.9)
+                dVal = parseTextLimit(.Text, 0.0001, 9999.9)
                 ' A typed minimum above the stored maximum is rejected and the previous minimum is
                 ' kept. An equal value is accepted.
-                If Val > settings.VCOparams.KvcoMax Then
+                If dVal > settings.VCOparams.KvcoMax Then
                     MsgBox("Factor must be less than Kvco Max")
-                    Val = settings.VCOparams.KvcoMin
+                    dVal = settings.VCOparams.KvcoMin
                 End If
             End If
-            .Text = stringRound(Val, 5, False, True, False)
-            settings.VCOparams.KvcoMin = Val
+            .Text = stringRound(dVal, 5, False, True, False)
+            settings.VCOparams.KvcoMin = dVal
         End With
     End Sub
 
@@ -181,21 +180,21 @@ Partial Public Class Form6950
     End Sub
 
     Private Sub updateKvcoMaxDsgnBox(Optional ByVal part As Short = -1)
-        Dim Val As Double
+        Dim dVal As Double
         With KvcoMaxDsgnBox
             If part > -1 Then
-                Val = settings.VCOparams.KvcoMax
+                dVal = settings.VCOparams.KvcoMax
             Else
-                Val = parseTextLimit(.Text, 0.0001, 9999.9)
+                dVal = parseTextLimit(.Text, 0.0001, 9999.9)
                 ' A typed maximum below the stored minimum is rejected and the previous maximum is
                 ' kept.
-                If Val < settings.VCOparams.KvcoMin Then
+                If dVal < settings.VCOparams.KvcoMin Then
                     MsgBox("Factor must be greater than Kvco Min")
-                    Val = settings.VCOparams.KvcoMax
+                    dVal = settings.VCOparams.KvcoMax
                 End If
             End If
-            .Text = stringRound(Val, 5, False, True, False)
-            settings.VCOparams.KvcoMax = Val
+            .Text = stringRound(dVal, 5, False, True, False)
+            settings.VCOparams.KvcoMax = dVal
         End With
     End Sub
     Private Sub FvcoMaxDsgnBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles FvcoMaxDsgnBox.KeyDown
@@ -317,22 +316,22 @@ Partial Public Class Form6950
     ''' phase-noise offset frequency.
     ''' </summary>
     Private Sub updateVCO1fBox(Optional ByVal part As Short = -1)
-        Dim Val As Double
+        Dim dVal As Double
         Dim tipStr As String
 
         With VCO1fBox
             .Enabled = Not settings.UseVCONoise
             If part > -1 Then
-                Val = settings.VCOparams.Freq1fKHz
+                dVal = settings.VCOparams.Freq1fKHz
             Else
-                Val = parseTextLimit(.Text, 0, 1000)
+                dVal = parseTextLimit(.Text, 0, 1000)
             End If
-            .Text = stringRound(Val, 4, False, True, False)
+            .Text = stringRound(dVal, 4, False, True, False)
             Regs6950.AutoRead = False
-            settings.VCOparams.Freq1fKHz = Val
+            settings.VCOparams.Freq1fKHz = dVal
             ' The tip text is taken from ToolTipCP and shown for 4 seconds next to the box.
             ' Clearing it when the values are consistent stops a stale warning from showing.
-            If Val >= settings.VCOparams.LmOffsetKHz Then
+            If dVal >= settings.VCOparams.LmOffsetKHz Then
                 ToolTipCPActive.Active = True
                 tipStr = ToolTipCP.GetToolTip(VCO1fBox)
                 ToolTipCPActive.Show(tipStr, VCO1fBox, 20, -85, 4000)
@@ -356,17 +355,17 @@ Partial Public Class Form6950
     End Sub
 
     Private Sub updateVCOPnBox(Optional ByVal part As Short = -1)
-        Dim Val As Double
+        Dim dVal As Double
         With VCOPnBox
             .Enabled = Not settings.UseVCONoise
             If part > -1 Then
-                Val = settings.VCOparams.LmDBc
+                dVal = settings.VCOparams.LmDBc
             Else
-                Val = parseTextLimit(.Text, -200, -10)
+                dVal = parseTextLimit(.Text, -200, -10)
             End If
-            .Text = stringRound(Val, 1, True, True, False)
+            .Text = stringRound(dVal, 1, True, True, False)
             Regs6950.AutoRead = False
-            settings.VCOparams.LmDBc = Val
+            settings.VCOparams.LmDBc = dVal
         End With
     End Sub
     Private Sub VCOFoffsetBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles VCOFoffsetBox.KeyDown
@@ -386,22 +385,22 @@ Partial Public Class Form6950
     ''' tip is anchored to VCO1fBox in both cases.
     ''' </summary>
     Private Sub updateVCOFoffsetBox(Optional ByVal part As Short = -1)
-        Dim Val As Double
+        Dim dVal As Double
         Dim tipStr As String
 
         With VCOFoffsetBox
             .Enabled = Not settings.UseVCONoise
             If part > -1 Then
-                Val = settings.VCOparams.LmOffsetKHz
+                dVal = settings.VCOparams.LmOffsetKHz
             Else
-                Val = parseTextLimit(.Text, 1, 9999)
+                dVal = parseTextLimit(.Text, 1, 9999)
             End If
-            .Text = stringRound(Val, 4, False, True, False)
+            .Text = stringRound(dVal, 4, False, True, False)
             Regs6950.AutoRead = False
-            settings.VCOparams.LmOffsetKHz = Val
+            settings.VCOparams.LmOffsetKHz = dVal
             ' At or below the corner counts as a conflict, matching the at-or-above test in
             ' updateVCO1fBox.
-            If Val <= settings.VCOparams.Freq1fKHz Then
+            If dVal <= settings.VCOparams.Freq1fKHz Then
                 ToolTipCPActive.Active = True
                 tipStr = ToolTipCP.GetToolTip(VCO1fBox)
                 ToolTipCPActive.Show(tipStr, VCO1fBox, 20, -85, 4000)
@@ -426,17 +425,17 @@ Partial Public Class Form6950
     End Sub
 
     Private Sub updateVCONoiseFloorBox(Optional ByVal part As Short = -1)
-        Dim Val As Double
+        Dim dVal As Double
         With VCONoiseFloorBox
             .Enabled = Not settings.UseVCONoise
             If part > -1 Then
-                Val = settings.VCOparams.LmFloorDBc
+                dVal = settings.VCOparams.LmFloorDBc
             Else
-                Val = parseTextLimit(.Text, -200, -100)
+                dVal = parseTextLimit(.Text, -200, -100)
             End If
-            .Text = stringRound(Val, 1, True, True, False)
+            .Text = stringRound(dVal, 1, True, True, False)
             Regs6950.AutoRead = False
-            settings.VCOparams.LmFloorDBc = Val
+            settings.VCOparams.LmFloorDBc = dVal
         End With
     End Sub
 
@@ -516,19 +515,19 @@ Partial Public Class Form6950
     ''' reference corner has a lower bound of 0.01 kHz rather than 0.
     ''' </summary>
     Private Sub updateRef1fBox(Optional ByVal getSettings As Boolean = False)
-        Dim Val As Double
+        Dim dVal As Double
         Dim tipStr As String
 
         With Ref1fBox
             .Enabled = Not settings.UseRefNoise
             If getSettings = True Then
-                Val = settings.REFparams.Freq1fKHz
+                dVal = settings.REFparams.Freq1fKHz
             Else
-                Val = parseTextLimit(.Text, 0.01, 1000)
+                dVal = parseTextLimit(.Text, 0.01, 1000)
             End If
-            .Text = stringRound(Val, 4, False, True, False)
-            settings.REFparams.Freq1fKHz = Val
-            If Val >= settings.REFparams.LmOffsetKHz Then
+            .Text = stringRound(dVal, 4, False, True, False)
+            settings.REFparams.Freq1fKHz = dVal
+            If dVal >= settings.REFparams.LmOffsetKHz Then
                 ToolTipCPActive.Active = True
                 tipStr = ToolTipCP.GetToolTip(Ref1fBox)
                 ToolTipCPActive.Show(tipStr, Ref1fBox, 20, -85, 4000)
@@ -552,16 +551,16 @@ Partial Public Class Form6950
     End Sub
 
     Private Sub updateRefPnBox(Optional ByVal getSettings As Boolean = False)
-        Dim Val As Double
+        Dim dVal As Double
         With RefPnBox
             .Enabled = Not settings.UseRefNoise
             If getSettings = True Then
-                Val = settings.REFparams.LmDBc
+                dVal = settings.REFparams.LmDBc
             Else
-                Val = parseTextLimit(.Text, -200, -10)
+                dVal = parseTextLimit(.Text, -200, -10)
             End If
-            .Text = stringRound(Val, 1, True, True, False)
-            settings.REFparams.LmDBc = Val
+            .Text = stringRound(dVal, 1, True, True, False)
+            settings.REFparams.LmDBc = dVal
         End With
     End Sub
 
@@ -578,20 +577,20 @@ Partial Public Class Form6950
     End Sub
 
     Private Sub updateRefFoffsetBox(Optional ByVal getSettings As Boolean = False)
-        Dim Val As Double
+        Dim dVal As Double
         Dim tipStr As String
         With RefFoffsetBox
             .Enabled = Not settings.UseRefNoise
             If getSettings = True Then
-                Val = settings.REFparams.LmOffsetKHz
+                dVal = settings.REFparams.LmOffsetKHz
             Else
-                Val = parseTextLimit(.Text, 0.01, 999)
+                dVal = parseTextLimit(.Text, 0.01, 999)
             End If
-            .Text = stringRound(Val, 4, False, True, False)
-            settings.REFparams.LmOffsetKHz = Val
+            .Text = stringRound(dVal, 4, False, True, False)
+            settings.REFparams.LmOffsetKHz = dVal
             ' At or below the corner counts as a conflict. The tip is anchored to Ref1fBox
             ' whichever box was edited.
-            If Val <= settings.REFparams.Freq1fKHz Then
+            If dVal <= settings.REFparams.Freq1fKHz Then
                 ToolTipCPActive.Active = True
                 tipStr = ToolTipCP.GetToolTip(Ref1fBox)
                 ToolTipCPActive.Show(tipStr, Ref1fBox, 20, -85, 4000)
@@ -616,17 +615,17 @@ Partial Public Class Form6950
     End Sub
 
     Private Sub updateRefNoiseFloorBox(Optional ByVal getSettings As Boolean = False)
-        Dim Val As Double
+        Dim dVal As Double
 
         With RefNoiseFloorBox
             .Enabled = Not settings.UseRefNoise
             If getSettings = True Then
-                Val = settings.REFparams.LmFloorDBc
+                dVal = settings.REFparams.LmFloorDBc
             Else
-                Val = parseTextLimit(.Text, -200, -100)
+                dVal = parseTextLimit(.Text, -200, -100)
             End If
-            .Text = stringRound(Val, 1, True, True, False)
-            settings.REFparams.LmFloorDBc = Val
+            .Text = stringRound(dVal, 1, True, True, False)
+            settings.REFparams.LmFloorDBc = dVal
         End With
     End Sub
     Private Sub RefNoiseCheckBox_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefNoiseCheckBox.Click
@@ -671,7 +670,7 @@ Partial Public Class Form6950
 
     Private Sub SyncMDDsgnBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SyncMDDsgnBox.SelectedIndexChanged
         If SuspendEvents Then Exit Sub
-        updateSyncMDDsngBox()
+        updateSyncMDDsgnBox()
         ' Every sync box is refreshed because a mode change can make entry 2 unavailable on all
         ' outputs.
         stuffSyncOutputParams(False)
@@ -681,7 +680,7 @@ Partial Public Class Form6950
     ''' SyncMD selects the sync pin mode. Its value also decides whether sync entry 2 is marked NA
     ''' in each output's sync box.
     ''' </summary>
-    Private Sub updateSyncMDDsngBox(Optional ByVal getSetting As Boolean = False)
+    Private Sub updateSyncMDDsgnBox(Optional ByVal getSetting As Boolean = False)
         If getSetting = True Then
             SyncMDDsgnBox.SelectedIndex = settings.SyncMD
         Else
@@ -698,14 +697,14 @@ Partial Public Class Form6950
             ' Takes the 5th character of the control name as the output index, e.g. "Sync3DsgnBox"
             ' gives 3. This only works while names keep that pattern and a single-digit index.
             indx = Val(Mid(.Name, 5, 1))
-            updateSyncDsngBox(indx)
+            updateSyncDsgnBox(indx)
             If indx = 4 Then
                 ' Events are suspended only around the plot list refresh and then restored, so the
                 ' delay box and derived frequencies below still update.
-                Dim suspendthestate As Boolean = SuspendEvents
+                Dim suspendState As Boolean = SuspendEvents
                 SuspendEvents = True
                 updateOutputPlotListBox(True, Nothing)
-                SuspendEvents = suspendthestate
+                SuspendEvents = suspendState
             End If
             updateDELDsgnBox(indx, False)
             updateCalcFreqs()
@@ -720,22 +719,22 @@ Partial Public Class Form6950
     ''' index changes below do not re-enter the change handlers. The caller's state is put back at
     ''' the end.
     ''' </summary>
-    Private Sub updateSyncDsngBox(ByVal index As Short, Optional ByVal getSetting As Boolean = False)
+    Private Sub updateSyncDsgnBox(ByVal index As Short, Optional ByVal getSetting As Boolean = False)
         Dim wasNA As Boolean
         Dim suspendState As Boolean = SuspendEvents
 
         SuspendEvents = True
-        Dim nonnadsgn As Boolean = settings.SyncMD = 0
+        Dim fldrvAvailable As Boolean = settings.SyncMD = 0
         With SyncDsgnBoxes(index)
             wasNA = False
             ' Compares against the list text, so the suffix is added or removed only once however
             ' often this runs.
-            If nonnadsgn And .Items(2) <> DSGNSYNCLIST(2) Then
+            If fldrvAvailable And .Items(2) <> DSGNSYNCLIST(2) Then
                 ' Records the selection before the item text is replaced, so a choice of entry 2
                 ' is still caught if the replacement changes the selection.
                 wasNA = (.SelectedIndex = 2)
                 .Items(2) = DSGNSYNCLIST(2)
-            ElseIf Not nonnadsgn And .Items(2) = DSGNSYNCLIST(2) Then
+            ElseIf Not fldrvAvailable And .Items(2) = DSGNSYNCLIST(2) Then
                 wasNA = (.SelectedIndex = 2)
                 .Items(2) += " NA"
             End If
@@ -745,7 +744,7 @@ Partial Public Class Form6950
             Else
                 ' Entry 2 is invalid while SyncMD is not 0, whether it was chosen before the
                 ' relabel or just now.
-                If wasNA Or (Not nonnadsgn And .SelectedIndex = 2) Then
+                If wasNA Or (Not fldrvAvailable And .SelectedIndex = 2) Then
                     .SelectedIndex = 0
                 End If
                 settings.Sync(index) = .SelectedIndex

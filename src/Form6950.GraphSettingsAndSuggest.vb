@@ -454,14 +454,10 @@ Partial Public Class Form6950
 
         Regs6950.AutoRead = False
 
-        Dim vcoMax As Double
         Dim foundWindow As Boolean = False
-        Dim vcoMin As Double
         Dim fpfd As Double
 
         With settings
-            vcoMax = .VCOparams.FreqMaxMHz
-            vcoMin = .VCOparams.FreqMinMHz
             fpfd = 0.0#
             ToolStripStatusText.Text = "Suggesting Part Parameters..."
 
@@ -509,9 +505,7 @@ Partial Public Class Form6950
         'It uses the present value of R and F unless told to use new R
         Regs6950.AutoRead = False
 
-        Dim result2use As Double
         Dim Fvco As Double
-        Dim divBase As Integer
         Dim tempString As String
         Dim OOBerrString As String
         Dim oobErr As Boolean = False
@@ -562,8 +556,6 @@ Partial Public Class Form6950
                     R2useint = CInt(.R)
                 Else
                     'Use same approach as in Stream button; find suggestR based on 
-                    divBase = Int(My.Resources.Rmax)
-                    result2use = 1000000000.0#
                     ' Passing 0 for Fpfd makes findR derive R from Fstep instead.
                     R2useint = findR(.FrefMHz, 0.0#, .FstepMHz, FstepErr)
                     displayRError(.FrefMHz, Fpfd, .FstepMHz, FstepErr, R2useint)
@@ -677,21 +669,19 @@ Partial Public Class Form6950
 
         'You can find either from the other; if Fpfd is set to 0, we'll try to find it from Fstep; otherwise,
         ' we'll set Fstep based on Fpfd & Fres
-        Dim testNum As Double = 1000000000.0#
-        Dim testDivider As Integer = 0
-        Dim temp As Integer
+        Dim R As Integer
         Dim divBase As Double
 
         If Fpfd = 0 Then
             ' Example: Fref 100 MHz and Fstep 0.3 MHz give R 333. The actual step is then 0.3003
             ' MHz, so FstepErr is 0.0003 MHz (0.3 kHz).
-            temp = CInt(Int(Fref / Fstep + 0.5)) 'add 0.5 so the + round-off error will be less positive.
-            divBase = Fref / temp
+            R = CInt(Int(Fref / Fstep + 0.5)) 'add 0.5 so the + round-off error will be less positive.
+            divBase = Fref / R
             FstepErr = System.Math.Abs(Fstep - divBase)
         Else
             ' get ref divider as the amount of division to get from Fref to pfd
-            temp = CInt(Int(Fref / Fpfd + 0.5)) 'add 0.5 so error will be less positive; round gives exact value
-            divBase = Fref / temp 'use to compute FpfdErr
+            R = CInt(Int(Fref / Fpfd + 0.5)) 'add 0.5 so error will be less positive; round gives exact value
+            divBase = Fref / R 'use to compute FpfdErr
             ' A step whose remainder against Fref/R is within 1e-6 MHz of 0 or of Fref/R counts as
             ' exact, as the floating remainder of an exact multiple can land just below Fref/R.
             If ((Fstep Mod divBase) < 0.000001) Or (divBase - (Fstep Mod divBase) < 0.000001) Then 'accept multiples as zero error
@@ -703,14 +693,14 @@ Partial Public Class Form6950
 
         ' check that the value falls in range of allowed Rs
 
-        If oobTest(temp, Val(My.Resources.Rmin), Val(My.Resources.Rmax)) Then temp = -temp
+        If oobTest(R, Val(My.Resources.Rmin), Val(My.Resources.Rmax)) Then R = -R
 
         ' An out-of-range R is returned negated, so callers test for <= 0 and displayRError shows
         ' -R as the rejected value.
-        Return temp
+        Return R
 
     End Function
-    Private Function minmizeStepError(ByRef Fref As Double, ByRef Fpfd As Double, ByRef Fstep As Double, ByRef O As Integer) As Double
+    Private Function minimizeStepError(ByRef Fref As Double, ByRef Fpfd As Double, ByRef Fstep As Double, ByRef O As Integer) As Double
 
     End Function
     ''' <summary>

@@ -9,7 +9,6 @@ Partial Public Class Form6950
 
         With settings
             Regs6950.AutoRead = False
-            Dim PartNum As Int16 = Regs6950.PART
             ' CDbl throws InvalidCastException on empty or non-numeric text.
             BWDsgnKHz = CDbl(BWDsgnBox.Text) * 1000.0
             Dim Kvco As Double = .CalcKvcoMHzV * 1000000.0
@@ -117,7 +116,6 @@ Partial Public Class Form6950
 
     Private Sub CopySysToLoopMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CopySysToLoopMenuItem.Click
         Dim j As Int16
-        Dim FLDRVVal As Boolean = True
         With Regs6950
             .AutoRead = False
             settings.N = .N
@@ -133,8 +131,7 @@ Partial Public Class Form6950
                 If dC.FLDRV_Enabled(j, .SyncMD, .SYNC_EN(j), .RDIVOUT) Then settings.FlDrv(j) = .SLVIN(j)
                 Select Case dC.DEL_Enabled(j, .SyncMD, .SYNC_EN(j), .SLVIN(j), .RDIVOUT)
                     Case False : settings.DEL(j) = 0
-                    ' FLDRVVal is always True, so this case is the enabled branch.
-                    Case FLDRVVal : settings.DEL(j) = .DEL(j)
+                    Case True : settings.DEL(j) = .DEL(j)
                 End Select
             Next
             settings.RDIVOUT = .RDIVOUT
@@ -150,7 +147,6 @@ Partial Public Class Form6950
 
     Private Sub CopyPlotMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CopyPlotMenuItem.Click
         Dim m As New System.IO.MemoryStream
-        Dim rcPlot1 = LoopDesignSimTab.TabPages(1).ClientRectangle
         ' The chart is saved as BMP and reloaded, because the clipboard needs an Image.
         plotChart1.SaveImage(m, System.Drawing.Imaging.ImageFormat.Bmp)
         Dim b As New Bitmap(m)
@@ -160,7 +156,6 @@ Partial Public Class Form6950
 
     Private Sub CopyTimePlotMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CopyTimePlotMenuItem.Click
         Dim m As New System.IO.MemoryStream
-        Dim rcPlot2 = LoopDesignSimTab.TabPages(2).ClientRectangle
         oscChart.SaveImage(m, System.Drawing.Imaging.ImageFormat.Bmp)
         Dim b As New Bitmap(m)
         Clipboard.Clear()

@@ -24,7 +24,7 @@ Partial Public Class Form6950
         Dim newVal As Integer
         'get setting or read box and make new setting
         If getSetting Then
-            newVal = CInt(settings.DEL(index))
+            newVal = settings.DEL(index)
         Else
             ' A disabled delay keeps its stored setting. The box then shows "NA" and newVal is not
             ' used.
@@ -60,7 +60,7 @@ Partial Public Class Form6950
     End Sub
 
     Private Sub stuffSyncParams()
-        updateSyncMDDsngBox(True)
+        updateSyncMDDsgnBox(True)
         stuffSyncOutputParams(True)
         updateSyncOut4GroupBox()
     End Sub
@@ -69,7 +69,7 @@ Partial Public Class Form6950
         Dim ii As Short
         ' There are five output channels, 0 to 4.
         For ii = 0 To 4S
-            updateSyncDsngBox(ii, getSetting)   'first the sync disable byte. the individual
+            updateSyncDsgnBox(ii, getSetting)   'first the sync disable byte. the individual
             updateDELDsgnBox(ii, getSetting)    'syncenables and DEL settins need the setting to be correct
         Next
     End Sub
@@ -226,9 +226,9 @@ Partial Public Class Form6950
 
     Private Sub FILTRDsgnBox_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles FILTRDsgnBox.SelectedIndexChanged
         If SuspendEvents Then Exit Sub
-        updateFILTRDsngBox()
+        updateFILTRDsgnBox()
     End Sub
-    Private Sub updateFILTRDsngBox(Optional getSetting As Boolean = False)
+    Private Sub updateFILTRDsgnBox(Optional getSetting As Boolean = False)
         If getSetting Then
             ' Setting SelectedIndex raises SelectedIndexChanged when the index changes. The
             ' handler then writes the same value back unless SuspendEvents is set.
@@ -240,9 +240,9 @@ Partial Public Class Form6950
 
     Private Sub FILTVDsgnBox_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles FILTVDsgnBox.SelectedIndexChanged
         If SuspendEvents Then Exit Sub
-        updateFILTVDsngBox()
+        updateFILTVDsgnBox()
     End Sub
-    Private Sub updateFILTVDsngBox(Optional getSetting As Boolean = False)
+    Private Sub updateFILTVDsgnBox(Optional getSetting As Boolean = False)
         If getSetting Then
             ' Same rule as FILTR: a changed index raises the handler, which writes the value back.
             FILTVDsgnBox.SelectedIndex = CInt(settings.FILTV)
@@ -253,9 +253,9 @@ Partial Public Class Form6950
 
     Private Sub LKWINDsgnBox_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles LKWINDsgnBox.SelectedIndexChanged
         If SuspendEvents Then Exit Sub
-        updateLKWINDsngBox()
+        updateLKWINDsgnBox()
     End Sub
-    Private Sub updateLKWINDsngBox(Optional getSetting As Boolean = False)
+    Private Sub updateLKWINDsgnBox(Optional getSetting As Boolean = False)
         If getSetting Then
             ' Same rule as FILTR: a changed index raises the handler, which writes the value back.
             LKWINDsgnBox.SelectedIndex = CInt(settings.LKWIN)
@@ -326,9 +326,9 @@ Partial Public Class Form6950
         updateRDsgnBox(True)          'update R
         updateNDsgnBox(True)          'update N
         updateMDsgnBoxes(True)        'update M
-        updateFILTRDsngBox(True)
-        updateFILTVDsngBox(True)
-        updateLKWINDsngBox(True)
+        updateFILTRDsgnBox(True)
+        updateFILTVDsgnBox(True)
+        updateLKWINDsgnBox(True)
 
         updateRDsgnLockBox(True)
         updateNDsgnLockBox(True)
@@ -343,17 +343,17 @@ Partial Public Class Form6950
     End Sub
 
     ''' <summary>
-    ''' This handler has no SuspendEvents check. Setting the index in updateIcpDsngBox(True)
+    ''' This handler has no SuspendEvents check. Setting the index in updateIcpDsgnBox(True)
     ''' therefore also rewrites CP and ICPmA and recomputes bandwidth whenever the index changes.
     ''' </summary>
     Private Sub IcpDsgnBox_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles IcpDsgnBox.SelectedIndexChanged
-        updateIcpDsngBox()
+        updateIcpDsgnBox()
         updateBWFreq()            'BW recalc
         checkBWFreq()
     End Sub
-    Private Sub updateIcpDsngBox(Optional getSetting As Boolean = False)
+    Private Sub updateIcpDsgnBox(Optional getSetting As Boolean = False)
         If getSetting Then
-            IcpDsgnBox.SelectedIndex = CInt(settings.CP)
+            IcpDsgnBox.SelectedIndex = settings.CP
         Else
             settings.CP = CByte(IcpDsgnBox.SelectedIndex)
             ' The current is read from the list text with Val, which takes only the leading number
@@ -608,7 +608,7 @@ Partial Public Class Form6950
     ''' </summary>
     Private Sub stuffLFParams()
 
-        updateIcpDsngBox(True)                  'stuff Icp
+        updateIcpDsgnBox(True)                  'stuff Icp
         updateRzDsgnBox(True)              'stuff Rz
         updateCiDsgnBox(True)
         updateCpDsgnBox(True)
@@ -643,47 +643,46 @@ Partial Public Class Form6950
         Dim FoutMaxMHz As Decimal
         Dim fStepErrppm As Decimal
         Dim ii As Short
-        Dim oobStr As String
+        Dim unitLabel As String
         ' Both fonts are regular, so an out-of-range value is marked by the red color alone.
-        Dim displayFont As New Drawing.Font(FpfdCalcBox.Font, FontStyle.Regular)
+        Dim highlightFont As New Drawing.Font(FpfdCalcBox.Font, FontStyle.Regular)
         Dim regularFont As New Drawing.Font(FpfdCalcBox.Font, FontStyle.Regular)
 
         ' Layout is held off while the fields are rewritten, then resumed once at the end.
         SuspendLayout()
 
-        ' oobStr is reused as the unit label for each frequency and is overwritten by every
-        ' selectUnits call.
-        oobStr = ""
+        ' unitLabel is reused for each frequency and is overwritten by every selectUnits call.
+        unitLabel = ""
         settings.CalcAll()
         fpfdMHz = settings.CalcFpfdMHz
         fpfdMaxMHz = CDec(Val(My.Resources.FpfdMax))
-        FpfdCalcBox.Text = selectUnits(fpfdMHz, 6, oobStr)
+        FpfdCalcBox.Text = selectUnits(fpfdMHz, 6, unitLabel)
         With FpfdCalcBox
             ' A True result from oobTest marks the box red. The range here is 0 to FpfdMax MHz.
-            If oobTest(CDbl(fpfdMHz), 0.0!, fpfdMaxMHz) Then
-                .Font = displayFont
+            If oobTest(fpfdMHz, 0.0!, fpfdMaxMHz) Then
+                .Font = highlightFont
                 .ForeColor = Color.Red
             Else
                 .Font = regularFont
                 .ForeColor = Color.Black
             End If
         End With
-        FpfdDsgnLabel.Text = oobStr
+        FpfdDsgnLabel.Text = unitLabel
 
         fStepMHz = settings.CalcFstepMHz
-        FstepCalcBox.Text = selectUnits(fStepMHz, 6, oobStr)
-        FstepDsgnLabel.Text = oobStr
+        FstepCalcBox.Text = selectUnits(fStepMHz, 6, unitLabel)
+        FstepDsgnLabel.Text = unitLabel
 
         fStepErrMHz = CDec(settings.CalcFstepErrMHz)
-        FstepErrCalcBox.Text = selectUnits(fStepErrMHz, 6, oobStr)
-        FstepErrDsgnLabel.Text = oobStr
+        FstepErrCalcBox.Text = selectUnits(fStepErrMHz, 6, unitLabel)
+        FstepErrDsgnLabel.Text = unitLabel
 
         fvcoMHz = settings.CalcFvcoMHz
         If fvcoMHz > 0 Then
             ' Step error relative to the VCO, e.g. 0.0001 MHz error at 2500 MHz gives 1e6 × 0.0001
             ' / 2500 = 0.04 ppm. The zero test keeps the Decimal division from throwing when the
             ' VCO frequency is 0.
-            fStepErrppm = CDec(1000000 * fStepErrMHz / fvcoMHz)
+            fStepErrppm = 1000000 * fStepErrMHz / fvcoMHz
         Else
             fStepErrppm = 0
         End If
@@ -692,8 +691,8 @@ Partial Public Class Form6950
         With FvcoCalcBox
             .Text = stringRound(fvcoMHz, 7, False, False, False)
             ' The VCO range comes from VCOparams rather than the resources.
-            If oobTest(CDbl(fvcoMHz), settings.VCOparams.FreqMinMHz, settings.VCOparams.FreqMaxMHz) Then
-                .Font = displayFont
+            If oobTest(fvcoMHz, settings.VCOparams.FreqMinMHz, settings.VCOparams.FreqMaxMHz) Then
+                .Font = highlightFont
                 .ForeColor = Color.Red
             Else
                 .Font = regularFont
@@ -731,7 +730,7 @@ Partial Public Class Form6950
                 ' Outputs are checked only against an upper limit, unlike the comparison and VCO
                 ' frequencies, which have a range.
                 If FoutMHz > FoutMaxMHz Then
-                    .Font = displayFont
+                    .Font = highlightFont
                     .ForeColor = Color.Red
                 Else
                     .Font = regularFont
@@ -756,17 +755,15 @@ Partial Public Class Form6950
             labelStr = "MHz"
             unitConv = 1
         End If
-        Return stringRound(CDec(freqMHz * unitConv), displayDigits, False, False, False)
+        Return stringRound(freqMHz * unitConv, displayDigits, False, False, False)
     End Function
 
     ''' <summary>
     ''' The computed bandwidth is also passed back to the caller through BWkHz.
     ''' </summary>
     Private Function updateBWFreq(Optional ByRef BWkHz As Double = 0.0, Optional ByRef FpfdKHz As Double = 0.0) As Boolean
-        Dim part As Short
         ' updates just the recommended BW frequency field
         Regs6950.AutoRead = False
-        part = Regs6950.PART
         BWkHz = settings.CalcBWkHz
         BWCalcBox.Text = stringRound(BWkHz, 3, False, True, False)
     End Function

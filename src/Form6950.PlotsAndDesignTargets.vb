@@ -8,7 +8,7 @@ Imports System.Runtime.InteropServices
 Partial Public Class Form6950
     Inherits Form
 
-#Region " Clock menu "
+#Region " File Menu "
 
     Private Sub LoadSettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadSettingsToolStripMenuItem.Click
         OpenFileDialog1.ShowDialog()
@@ -16,7 +16,7 @@ Partial Public Class Form6950
 
 #End Region
 
-#Region " Edit Menu "
+#Region " Import and Export "
 
     Private Sub ImportRefNoiseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ImportRefNoiseToolStripMenuItem.Click
         If OpenFileDialog2.ShowDialog() = DialogResult.OK Then
@@ -116,7 +116,6 @@ Partial Public Class Form6950
 #Region "Plotting"
     Private Sub PlotButton_Click(sender As Object, e As EventArgs) Handles PlotButton.Click
         Regs6950.AutoRead = False
-        Dim regPART As Byte = Regs6950.PART
 
         ToolStripStatusText.Text = "Plotting..."
 
@@ -174,26 +173,26 @@ Partial Public Class Form6950
                 Dim XC As Double
                 Dim YC As Double
                 Dim datapoint As DataPoint
-                Dim saString As String
-                Dim Tb As TextAnnotation = New TextAnnotation
+                Dim pointText As String
+                Dim pointLabel As TextAnnotation = New TextAnnotation
                 If result.ChartElementType = ChartElementType.DataPoint Then
                     datapoint = result.Object
                     XC = datapoint.XValue
                     YC = datapoint.YValues(0)
-                    saString = "(" & stringRound(XC, 4)
-                    saString &= ", " & stringRound(YC, 4) & ")"
+                    pointText = "(" & stringRound(XC, 4)
+                    pointText &= ", " & stringRound(YC, 4) & ")"
                     ' A cursor on a logarithmic axis is positioned in log10 units, so 1000 becomes
                     ' 3. The label text above is built first, from the raw value.
                     If .AxisX.IsLogarithmic Then XC = Log10(XC)
                     .CursorX.SetCursorPosition(XC)
                     .CursorY.SetCursorPosition(YC)
                     ' The chart must carry a TextAnnotation at index 0, or this cast fails.
-                    Tb = plotChart1.Annotations(0)
-                    Tb.Text = saString
-                    Tb.Visible = True
+                    pointLabel = plotChart1.Annotations(0)
+                    pointLabel.Text = pointText
+                    pointLabel.Visible = True
                 Else
-                    Tb = plotChart1.Annotations(0)
-                    Tb.Visible = False
+                    pointLabel = plotChart1.Annotations(0)
+                    pointLabel.Visible = False
                     ' A NaN position hides both cursors when the click misses a data point.
                     .CursorY.SetCursorPosition(Double.NaN)
                     .CursorX.SetCursorPosition(Double.NaN)
@@ -214,14 +213,14 @@ Partial Public Class Form6950
         ' The X grid spacing is recomputed whenever the user zooms or scrolls the time axis.
         sizeXgrid(oscChart, False)
     End Sub
-    Private Sub oscChart_CursorChanged(sender As Object, e As EventArgs) Handles oscChart.CursorPositionChanged
+    Private Sub oscChart_CursorPositionChanged(sender As Object, e As EventArgs) Handles oscChart.CursorPositionChanged
         updateOscChartCursorBoxes()
     End Sub
     ''' <summary>
-    ''' Wired to MouseDown despite the name. Only the middle button places the second cursor, and
-    ''' the last series is its vertical marker line.
+    ''' Only the middle button places the second cursor, and the last series is its vertical marker
+    ''' line.
     ''' </summary>
-    Private Sub oscChart_MouseClick(sender As Object, e As MouseEventArgs) Handles oscChart.MouseDown
+    Private Sub oscChart_MouseDown(sender As Object, e As MouseEventArgs) Handles oscChart.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Middle Then
             Dim serIndex As Integer = oscChart.Series.Count - 1
 
@@ -256,7 +255,7 @@ Partial Public Class Form6950
     ''' Resets any zoom and clears both cursors: the X cursor through NaN and the second cursor by
     ''' emptying the marker series.
     ''' </summary>
-    Private Sub oscChart_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles oscChart.DoubleClick
+    Private Sub oscChart_DoubleClick(sender As Object, e As MouseEventArgs) Handles oscChart.DoubleClick
         Dim serIndex As Integer
         With oscChart.ChartAreas(0)
             With .AxisX.ScaleView
@@ -604,7 +603,7 @@ Partial Public Class Form6950
     End Sub
 
     Private Sub updateFoutDsgnBox(ByVal index As Short, Optional getSettings As Boolean = False)
-        Dim getDouble As Double
+        Dim freqMHz As Double
         Dim stringVal As String
 
         With settings
@@ -613,20 +612,20 @@ Partial Public Class Form6950
                 ' FvcoMHz into every output. Mode 1 copies output 0 into outputs 1 to 4.
                 Select Case .OutputDsgnSel
                     Case 0
-                        getDouble = .FvcoMHz
-                        .FoutMHz(index) = getDouble
+                        freqMHz = .FvcoMHz
+                        .FoutMHz(index) = freqMHz
                         FoutDsgnBoxes(index).Enabled = False
                     Case 1
                         If index = 0 Then
-                            getDouble = .FoutMHz(0)
+                            freqMHz = .FoutMHz(0)
                             FoutDsgnBoxes(index).Enabled = True
                         Else
-                            getDouble = .FoutMHz(0)
-                            If getDouble <> 0 Then .FoutMHz(index) = getDouble
+                            freqMHz = .FoutMHz(0)
+                            If freqMHz <> 0 Then .FoutMHz(index) = freqMHz
                             FoutDsgnBoxes(index).Enabled = False
                         End If
                     Case 2
-                        getDouble = .FoutMHz(index)
+                        freqMHz = .FoutMHz(index)
                         FoutDsgnBoxes(index).Enabled = True
                 End Select
             Else
@@ -645,17 +644,17 @@ Partial Public Class Form6950
                 With FoutDsgnBoxes(index)
                     ' Choosing any list entry stores 0. Only typed text is parsed as a frequency.
                     If .SelectedIndex >= 0 Then
-                        getDouble = 0
+                        freqMHz = 0
                     Else
-                        getDouble = parseTextLimit(.Text, 0.1, fMax)
+                        freqMHz = parseTextLimit(.Text, 0.1, fMax)
                     End If
                 End With
-                .FoutMHz(index) = getDouble
+                .FoutMHz(index) = freqMHz
             End If
         End With
         With FoutDsgnBoxes(index)
-            If getDouble <> 0 Then
-                stringVal = stringRound(getDouble, 5, False, True)
+            If freqMHz <> 0 Then
+                stringVal = stringRound(freqMHz, 5, False, True)
             Else
                 ' A zero frequency is shown as the first list entry.
                 .SelectedIndex = 0
@@ -670,7 +669,7 @@ Partial Public Class Form6950
         With settings
             ' Stored in every path so the setting always matches the box, including 0 when a list
             ' entry is shown.
-            .FoutMHz(index) = getDouble
+            .FoutMHz(index) = freqMHz
         End With
     End Sub
 #End Region
