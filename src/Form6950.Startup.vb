@@ -58,7 +58,7 @@ Partial Public Class Form6950
                 temp = Regs6950(.addr590)
                 ' Strings.Left returns the whole string when it is shorter than the prefix, so a
                 ' short or empty reply fails the match and sets status -3.
-                If Not Strings.Left(temp, Len("CALTEZA")) = "CALTEZA" Then
+                If Not Strings.Left(temp, Len(dC.PARTID)) = dC.PARTID Then
                     status = -3
                 End If
             End If

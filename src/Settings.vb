@@ -136,7 +136,7 @@ Public Module settings
 
     Public Function loadNoiseData(ByRef form As OpenFileDialog, ByRef settings As settingsClass, ByRef IOType As Short) As Boolean
         Dim plot1 As New plotting.plotData
-        Dim Shortcount As Short
+        Dim pointCount As Short
 
         loadNoiseData = False
         If (form.FileName <> "") Then
@@ -149,28 +149,28 @@ Public Module settings
                     .SetDelimiters(",", " ", vbTab)
                     .TrimWhiteSpace = True
                     Dim currentRow As String()
-                    Shortcount = 0
+                    pointCount = 0
 
                     ' Loop through all fields in the file. 
                     While Not .EndOfData
-                        If Shortcount > 1999 Then
+                        If pointCount > 1999 Then
                             MsgBox("Number of points exceeds 2000." & vbCrLf _
                                 & "Import terminated.")
                             MyReader.Close()
                             Exit While
                         Else
                             currentRow = .ReadFields()
-                            loadNoiseData = parseNoiseLine(currentRow, plot1, Shortcount)
+                            loadNoiseData = parseNoiseLine(currentRow, plot1, pointCount)
                             If loadNoiseData = True Then Exit While
-                            Shortcount = Shortcount + 1
+                            pointCount = pointCount + 1
                         End If
                     End While
                     If loadNoiseData = False Then
                         Select Case IOType
                             Case 0
-                                settings.RefNoise.copyData(plot1, Shortcount, 0)
+                                settings.RefNoise.copyData(plot1, pointCount, 0)
                             Case 1
-                                settings.VCONoise.copyData(plot1, Shortcount, 0)
+                                settings.VCONoise.copyData(plot1, pointCount, 0)
                         End Select
                     End If
                 End With
@@ -231,13 +231,10 @@ Public Module settings
         Dim outFile As System.IO.StreamWriter = Nothing
         Dim tempStr As String
         Dim i, j As Integer
-        Dim c As Byte
         Dim series As Short
 
         saveNoiseData = False
         Form6950.Regs6950.AutoRead = False  ' Prevent AutoRead from messing up upcoming register writes
-
-        c = Form6950.Regs6950.PART 'Read Device Identification register. Force a register read by setting AutoRead to False
 
         If (form.FileName <> "") Then
             Select Case IOType
@@ -703,16 +700,16 @@ Public Module settings
 
         Public ReadOnly Property CalcFoutMHz(ByVal index As Short) As Decimal
             Get
-                Dim temp As Decimal
+                Dim divider As Decimal
                 If pInputsChanged = True Then  ' Check to see if an input value changed and update all output values if so.
                     CalcAll()
                 ElseIf pDoCalc = True Then
-                    temp = pM(index)
-                    If temp = 0 Then temp = 1
+                    divider = pM(index)
+                    If divider = 0 Then divider = 1
                     If RDIVOUT = 1 And index = 4 Then
-                        pFoutCalcMHz(index) = pFpfdMHz / temp
+                        pFoutCalcMHz(index) = pFpfdMHz / divider
                     Else
-                        pFoutCalcMHz(index) = pFvcoCalcMHz / temp
+                        pFoutCalcMHz(index) = pFvcoCalcMHz / divider
                     End If
                 End If
                 Return pFoutCalcMHz(index)
@@ -776,9 +773,9 @@ Public Module settings
         End Property
 
         Public Function CalcVCOLm() As Double
-            Dim LmNorm As Double
-            LmNorm = 20 * Math.Log10(CalcFvcoMHz / VCOparams.Freq0Lm)
-            Return VCOparams.LmDBc + LmNorm
+            Dim vcoScaleDB As Double
+            vcoScaleDB = 20 * Math.Log10(CalcFvcoMHz / VCOparams.Freq0Lm)
+            Return VCOparams.LmDBc + vcoScaleDB
         End Function
 
         Public ReadOnly Property LmNorm() As Double
@@ -790,9 +787,7 @@ Public Module settings
 
         Public ReadOnly Property LmNorm1f() As Double
             Get
-                Dim tempLmNorm1f As Double
-                tempLmNorm1f = LmNorm1fBase + LmNorm - LmNormIntBase
-                Return tempLmNorm1f
+                Return LmNorm1fBase + LmNorm - LmNormIntBase
             End Get
         End Property
 

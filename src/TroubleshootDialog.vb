@@ -172,7 +172,7 @@ Public Class TroubleshootDialog
 
     Private Function freqPlanCheck(ByVal dS As settings.settingsClass) As Boolean
         Dim Fvco As Double
-        Dim OblochCheck As Boolean = False
+        Dim freqPlanOK As Boolean = False
         Dim msgStr(1, 2) As String
 
         msgStr(0, 0) = "OK. Fref and Fpfd in range (Fref given in System Tab)."
@@ -182,8 +182,7 @@ Public Class TroubleshootDialog
         msgStr(1, 1) = "Fvco out of range. Change N divider."
         msgStr(1, 2) = "Frf out of range. Change N or O divider."
 
-        Dim N, O As Double
-        Dim PART As Int16
+        Dim O As Double
         Dim R As Double
 
         With Form6950.Regs6950
@@ -203,10 +202,8 @@ Public Class TroubleshootDialog
                     fillText(msgStr, freqBoxes, 0, False, 2)
                 Else
                     fillText(msgStr, freqBoxes, 0, True, 1)
-                    N = .Regs6950.N
                     O = .Regs6950.M(0)
                     Fvco = dS.CalcFvcoMHz
-                    PART = .Regs6950.PART
                     'Test if Fvco is in range
                     If .oobTest(Fvco, dS.VCOparams.FreqMinMHz, dS.VCOparams.FreqMaxMHz) Then
                         fillText(msgStr, freqBoxes, 1, False, 1)
@@ -218,14 +215,14 @@ Public Class TroubleshootDialog
                             fillText(msgStr, freqBoxes, 1, False, 2)
                         Else
                             fillText(msgStr, freqBoxes, 1, True, 1)
-                            OblochCheck = True
+                            freqPlanOK = True
                         End If
                     End If
                 End If
             End If
         End With
         ' This is True only when every range test in both rows passed.
-        Return (OblochCheck)
+        Return (freqPlanOK)
     End Function
 
     Private Function pdCheck() As Boolean

@@ -1727,13 +1727,13 @@ Public Module plotting
             Dim newSrch As Boolean = True
             ' addPNdBc is power-summed only when it is negative, so 0 leaves it out. The offset is
             ' added in dB before that sum.
-            Dim boolAdd As Boolean = addPNdBc < 0
+            Dim addNoise As Boolean = addPNdBc < 0
             With plotData
 
                 For i As Integer = 0 To .numPoints - 1
 
                     .yVals(series)(i) = interpPoints(srcData, .xVals(i), newSrch) + offset
-                    If boolAdd Then
+                    If addNoise Then
                         .yVals(series)(i) = sumPowDB(.yVals(series)(i), addPNdBc)
                     End If
 
