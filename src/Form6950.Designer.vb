@@ -1017,13 +1017,13 @@ Partial Class Form6950
         'RESET_NBox
         '
         resources.ApplyResources(Me.RESET_NBox, "RESET_NBox")
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
-        Me.InitializeComponentPart7()
-        Me.InitializeComponentPart8()
+        Me.InitializeSystemTab()
+        Me.InitializeDesignTabs()
+        Me.InitializeFilterAndSimulationTabs()
+        Me.InitializeRegisterBitGroup()
+        Me.InitializeRegisterBitBoxes()
+        Me.InitializeRegisterRows()
+        Me.InitializeMenusAndStatusBar()
 
     End Sub
 

@@ -5,7 +5,7 @@ Partial Class Form6950
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart8()
+    Private Sub InitializeMenusAndStatusBar()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form6950))
         Me.TextBox102.BackColor = System.Drawing.SystemColors.Control
         Me.TextBox102.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle

@@ -2,7 +2,7 @@ Partial Class Form6950
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeRegisterBitBoxes()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form6950))
         resources.ApplyResources(BB035, "BB035")
         BB035.ForeColor = System.Drawing.SystemColors.ControlText

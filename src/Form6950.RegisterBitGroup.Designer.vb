@@ -1,7 +1,7 @@
 Partial Class Form6950
 	Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
-	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart5()
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeRegisterBitGroup()
 		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form6950))
 		Me.GroupBox12.Controls.Add(BB036)
 		Me.GroupBox12.Controls.Add(BB035)

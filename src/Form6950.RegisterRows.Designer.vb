@@ -7,7 +7,7 @@ Partial Class Form6950
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeRegisterRows()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form6950))
         TextBox18.BackColor = System.Drawing.SystemColors.Control
         TextBox18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
