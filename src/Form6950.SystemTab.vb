@@ -288,7 +288,7 @@ Partial Public Class Form6950
                 If RegVal = 0 Then RegVal = 1
                 ' When RDIVOUT is 1, output 4 divides Fpfd instead of Fvco. With Fpfd 25 MHz and
                 ' M4 = 5 it shows 5 MHz, not Fvco/5.
-                If index = 4 And .RDIVOUT = 1 Then
+                If index = outputs.rdiv And .RDIVOUT = 1 Then
                     Frfi(index) = Fpfd / RegVal 'FPFD/M
                 Else
                     Frfi(index) = Fvco / RegVal
@@ -429,7 +429,7 @@ Partial Public Class Form6950
         With Regs6950
             .AutoRead = readPart
             ' SYNC_EN4 can only be changed while RDIVOUT is 0.
-            If index = 4 Then SyncEnBoxes(index).Enabled = (.RDIVOUT = 0)
+            If index = outputs.rdiv Then SyncEnBoxes(index).Enabled = (.RDIVOUT = 0)
             SyncEnBoxes(index).Checked = -.SYNC_EN(index)
         End With
     End Sub

@@ -706,7 +706,7 @@ Public Module settings
                 ElseIf pDoCalc = True Then
                     divider = pM(index)
                     If divider = 0 Then divider = 1
-                    If RDIVOUT = 1 And index = 4 Then
+                    If RDIVOUT = 1 And index = outputs.rdiv Then
                         pFoutCalcMHz(index) = pFpfdMHz / divider
                     Else
                         pFoutCalcMHz(index) = pFvcoCalcMHz / divider
@@ -793,7 +793,7 @@ Public Module settings
 
         Public Property SyncEn(ByVal index As Short) As Byte
             Get
-                If ((RDIVOUT = 0) Or (index < 4)) And (Sync(index) > 0) Then
+                If ((RDIVOUT = 0) Or (index < outputs.rdiv)) And (Sync(index) > 0) Then
                     Return 1
                 End If
                 Return 0
